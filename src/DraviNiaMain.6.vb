@@ -8,10 +8,10 @@ Partial Public Class DraviNiaMain
 
     Private Sub InactivityTimer_Tick(sender As Object, e As EventArgs) Handles InactivityTimer.Tick
         Dim dt = _inactiveTimeRetriever.GetInactiveTime()
-        If dt = Nothing Then
-        ElseIf dt.TotalSeconds > 60 Then
-            labInactive.Text = String.Format("Inactive for {0}s", CInt(dt.TotalSeconds))
-            If dt.totalseconds > (idleSec * 60) Then
+        If Not dt.HasValue Then
+        ElseIf dt.Value.TotalSeconds > 60 Then
+            labInactive.Text = String.Format("Inactive for {0}s", CInt(dt.Value.TotalSeconds))
+            If dt.Value.TotalSeconds > (idleSec * 60) Then
                 InactivityTimer.Stop()
                 If cmy = "AFC" Then
                     GetCmy()
@@ -453,6 +453,7 @@ Partial Public Class DraviNiaMain
                         qes.message(3, "DraviNia LOGIN", "UNATHORIZED USER||LEVEL " & ui.lev.ToString & "|CONTACT HIGHER AUTHORITY")
                     Else
                         cy = wsd.GetCommunity(ui.cmy)
+                        CmyName = ui.cmy
                         odx = -1
                         If cy.exm = "success" Then
                             For rc = 0 To (cy.nog - 1)

@@ -221,6 +221,7 @@ Partial Public Class DraviNiaMain
     Private Sub VoucherPrint()
         If qes.message(4, "PRINT VOUCHERS", "Vouchers") = True Then
             pnt = New PrintReport
+            pnt.PrintVoucherReport()
         End If
     End Sub
 

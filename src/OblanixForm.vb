@@ -8,7 +8,7 @@ Imports System.Drawing
 
 
 Public Class OblanixForm
-    Private SqlCnCmy As String = "Server=10.127.37.13;Port=3306;User=root;Password=YOUR_PASSWORD;Database=cmysew"
+    Private SqlCnCmy As String = My.Settings.cmysewConnectionString
     Private balATG As Double
     Private pnt As PrintReport
     Protected WithEvents pd As PrintDocument
@@ -349,6 +349,7 @@ Public Class OblanixForm
         Dim r = cal.ShowDialog(Me)
         If r = DialogResult.OK Then
             pnt = New PrintReport
+            sDt = cal.sDate : eDt = cal.eDate : pnt.PrintOblanixTransactionDate() : DraviNiaMain.resetStartEndDate()
         End If
 
     End Sub

@@ -23,6 +23,7 @@ Public Class Question
         txtUser.Text = Nothing
         txtPassword.Text = Nothing
         ' Modify visibility 
+        btnCancel.Visible = True
         If m = 0 Then
             ' COMMUNITY INPUT 
             txtOut.Visible = False
@@ -163,7 +164,7 @@ Public Class Question
     Private Sub txtCmy_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCmy.TextChanged
 
         ' If text is not AFC, create password entry
-        If txtCmy.Text.ToUpper.StartsWith("AF") = False And txtCmy.Text.Length = 1 Then
+        If txtCmy.Text.ToUpper.StartsWith("AF") = False And txtCmy.Text.Length = 2 Then
             ' Show Save Details check button
             chkSaveDetails.Visible = True
             ' Modify message text. 
@@ -187,7 +188,7 @@ Public Class Question
             If My.Settings.saveCmyPassword = True Then
                 txtPassword.Text = My.Settings.lastCmyPassword
             End If
-        ElseIf txtCmy.Text.Length = 1 Then
+        ElseIf txtCmy.Text.Length = 2 Then
             chkSaveDetails.Visible = True
             ' Bigger size for community text box
             txtCmy.Size = New System.Drawing.Size(93, 26)
@@ -201,7 +202,7 @@ Public Class Question
             labPassword.Visible = True
             ' Check if details are stored
             If My.Settings.saveUserPassword = True Then
-                txtUser.Text = My.Settings.lastUserPassword
+                txtUser.Text = My.Settings.lastUser
             End If
         End If
     End Sub

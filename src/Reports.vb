@@ -14,7 +14,7 @@ Imports DraviNia.solvara
 ''' drawn page by page from web-service data. Paging and totals live in shared fields, so only one
 ''' preview can render at a time.
 ''' </summary>
-Public Class Reports
+Public Class PrintReport
 
     Dim idoc As iTextSharp.text.Document
     Dim wrt As iTextSharp.text.pdf.PdfWriter
@@ -34,16 +34,13 @@ Public Class Reports
     Dim f16 As System.Drawing.Font = New System.Drawing.Font("Ariel", 16, FontStyle.Bold, GraphicsUnit.Point)
     Dim f18 As System.Drawing.Font = New System.Drawing.Font("Ariel", 18, FontStyle.Bold, GraphicsUnit.Point)
 
-    Dim ta As solvara.TransactionsAudit = New solvara.TransactionsAudit
-    Dim tx As solvara.Transactions = New solvara.Transactions
-    Dim ex As solvara.Taxes = New solvara.Taxes
-    Dim ar As solvara.BetReply = New solvara.BetReply
-    Dim br As solvara.transactioninfo = New solvara.transactioninfo
-    Dim vs As solvara.VenueSummary = New solvara.VenueSummary
-    Dim cs As solvara.DateSummary = New solvara.DateSummary
-    Dim pp As solvara.DayReport = New solvara.DayReport
-    Dim sw As solvara.FeeReport = New solvara.FeeReport
-    Dim vx As solvara.Vouchers = New solvara.Vouchers
+    Dim ta As EVVETIX.Transactions = New EVVETIX.Transactions
+    Dim tx As EVVETIX.Transactions = New EVVETIX.Transactions
+    Dim ar As EVVETIX.BetReply = New EVVETIX.BetReply
+    Dim br As EVVETIX.transactioninfo = New EVVETIX.transactioninfo
+    Dim cs As EVVETIX.DateSummary = New EVVETIX.DateSummary
+    Dim sw As EVVETIX.FeeReport = New EVVETIX.FeeReport
+    Dim vx As EVVETIX.Vouchers = New EVVETIX.Vouchers
     Dim doc As PrintDocument
     Dim pvd As PrintPreviewDialog
     Dim MaxPage As Integer = 0
@@ -146,122 +143,144 @@ Public Class Reports
         Return pp
     End Function
 
-    Public Function displayGrpTotalsPDF() As String
+    Public Function displayGrpTotalsPDF(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeGrpTotalsPDF(DraviNiaMod.ReportMode, cmy, org, grp, sDt, eDt)
+        pp = svc.makeGrpTotalsPDF(DraviNiaMod.ReportMode, cmy, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
-    Public Function displayOrgTotalsPDF() As String
+    Public Function displayOrgTotalsPDF(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeOrgTotalsPDF(DraviNiaMod.ReportMode, cmy, org, grp, sDt, eDt)
-        pp = displayPDF(pp)
-        Windows.Forms.Cursor.Current = Cursors.Default
-        Return pp
-    End Function
-
-    Public Function displayComTotalsPDF() As String
-        Windows.Forms.Cursor.Current = Cursors.WaitCursor
-        Dim svc As BELSAVIK.Service1
-        Dim pp As String = ""
-        svc = New BELSAVIK.Service1
-        pp = svc.makeComTotalsPDF(DraviNiaMod.ReportMode, cmy, org, grp, sDt, eDt)
+        pp = svc.makeOrgTotalsPDF(DraviNiaMod.ReportMode, cmy, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
 
-    Public Function displayVenTotalsPDF() As String
+    Public Function displayComTotalsPDF(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeVenTotalsPDF(DraviNiaMod.ReportMode, cmy, org, grp, sDt, eDt)
+        pp = svc.makeComTotalsPDF(DraviNiaMod.ReportMode, cmy, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
 
-    Public Function displayCashReport() As String
+    Public Function displayVenTotalsPDF(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeCashReportPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDt, eDt)
+        pp = svc.makeVenTotalsPDF(DraviNiaMod.ReportMode, cmy, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
 
-    Public Function displayCashReportSummary() As String
+    Public Function displayCashReport(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeCashSummaryPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDt, eDt)
+        pp = svc.makeCashReportPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
 
-    Public Function displayTransactions() As String
+    Public Function displayCashReportSummary(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeTransactionsPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDt, eDt)
+        pp = svc.makeCashSummaryPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
 
-    Public Function displayTransactionsVenue() As String
+    Public Function displayTransactions(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeTransactionsVenuePDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDt, eDt)
+        pp = svc.makeTransactionsPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
 
-    Public Function displayDayReport() As String
+    Public Function displayTellerTransactions(ByVal sDate As String, ByVal eDate As String) As String
+        Windows.Forms.Cursor.Current = Cursors.WaitCursor
+        Dim svc As BELSAVIK.Service1
+        Dim pp As String = ""
+        svc = New BELSAVIK.Service1
+        pp = svc.makeTellerTransactionsPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDate, eDate)
+        pp = displayPDF(pp)
+        Windows.Forms.Cursor.Current = Cursors.Default
+        Return pp
+    End Function
+
+    Public Function displayTransactionsVenue(ByVal sDate As String, ByVal eDate As String) As String
+        Windows.Forms.Cursor.Current = Cursors.WaitCursor
+        Dim svc As BELSAVIK.Service1
+        Dim pp As String = ""
+        svc = New BELSAVIK.Service1
+        pp = svc.makeTransactionsVenuePDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDate, eDate)
+        pp = displayPDF(pp)
+        Windows.Forms.Cursor.Current = Cursors.Default
+        Return pp
+    End Function
+
+    Public Function displayDayReport(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
         ' lid comes before cmy in this call, unlike most other make calls.
-        pp = svc.makeDayReportPDF(DraviNiaMod.ReportMode, lid, cmy, org, grp, sDt, eDt)
+        pp = svc.makeDayReportPDF(DraviNiaMod.ReportMode, lid, cmy, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
 
-    Public Function displayTransactionDate() As String
+    Public Function displayTransactionDate(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeTransactionsDatePDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDt, eDt)
+        pp = svc.makeTransactionsDatePDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
 
-    Public Function displayBetView() As String
+    Public Function displayTransactionDateRegion(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeBetViewPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDt, eDt)
+        pp = svc.makeTransactionsDateRegionPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDate, eDate)
+        pp = displayPDF(pp)
+        Windows.Forms.Cursor.Current = Cursors.Default
+        Return pp
+    End Function
+
+    Public Function displayBetView(ByVal sDate As String, ByVal eDate As String) As String
+        Windows.Forms.Cursor.Current = Cursors.WaitCursor
+        Dim svc As BELSAVIK.Service1
+        Dim pp As String = ""
+        svc = New BELSAVIK.Service1
+        pp = svc.makeBetViewPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
@@ -280,23 +299,23 @@ Public Class Reports
         Return pp
     End Function
 
-    Public Function displayTracksReport() As String
+    Public Function displayTracksReport(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeTracksReportPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDt, eDt)
+        pp = svc.makeTracksReportPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
 
-    Public Function displayOuts() As String
+    Public Function displayOuts(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeOutsPDF(DraviNiaMod.ReportMode, cmy, org, sDt, eDt)
+        pp = svc.makeOutsPDF(DraviNiaMod.ReportMode, cmy, org, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
@@ -314,25 +333,25 @@ Public Class Reports
         Return pp
     End Function
 
-    Public Function displayTaxes() As String
+    Public Function displayTaxes(ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeTaxesPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDt, eDt)
+        pp = svc.makeTaxesPDF(DraviNiaMod.ReportMode, cmy, lid, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
     End Function
 
-    Public Function displayTransfers(ByVal xid As Integer, ByVal o As String, ByVal g As String) As String
+    Public Function displayTransfers(ByVal xid As Integer, ByVal o As String, ByVal g As String, ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
         ' o and g come from the caller and take the place of the org and grp fields for this
         ' report.
-        pp = svc.makeTransfersReportPDF(DraviNiaMod.ReportMode, xid, cmy, o, g, sDt, eDt)
+        pp = svc.makeTransfersReportPDF(DraviNiaMod.ReportMode, xid, cmy, o, g, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp
@@ -341,12 +360,12 @@ Public Class Reports
     ''' <summary>
     ''' The cid parameter hides the class field of the same name, and only the argument is sent.
     ''' </summary>
-    Public Function displayCIDTransactions(ByVal cid As Int64) As String
+    Public Function displayCIDTransactions(ByVal cid As Int64, ByVal sDate As String, ByVal eDate As String) As String
         Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Dim svc As BELSAVIK.Service1
         Dim pp As String = ""
         svc = New BELSAVIK.Service1
-        pp = svc.makeCIDTransactionsPDF(DraviNiaMod.ReportMode, cmy, cid, org, grp, sDt, eDt)
+        pp = svc.makeCIDTransactionsPDF(DraviNiaMod.ReportMode, cmy, cid, org, grp, sDate, eDate)
         pp = displayPDF(pp)
         Windows.Forms.Cursor.Current = Cursors.Default
         Return pp

@@ -136,7 +136,7 @@ Public Class accountTransfers
                         If nat1 = "" Then
                             lstVenues.Items(srcRow).SubItems(6).Text = r.bal.ToString
                         Else
-                            lstVenues.Items(srcRow).SubItems(9).Text = r.bal.ToString
+                            lstVenues.Items(srcRow).SubItems(9).Text = r.balUS.ToString
                         End If
 
                         r = New EVVETIX.balance
@@ -144,7 +144,7 @@ Public Class accountTransfers
                         If nat2 = "" Then
                             lstVenues.Items(dstRow).SubItems(6).Text = r.bal.ToString
                         Else
-                            lstVenues.Items(dstRow).SubItems(9).Text = r.bal.ToString
+                            lstVenues.Items(dstRow).SubItems(9).Text = r.balUS.ToString
                         End If
 
                         labError.Text = r.exm & "-US=" & r.exmUS

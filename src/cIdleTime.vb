@@ -39,7 +39,12 @@ Public Class cIdleTime
         lInputInfo.cbSize = Marshal.SizeOf(lInputInfo)
 
         'Get the time LastInputInfo from the system
-        Dim ret As Boolean = GetLastInputInfo(lInputInfo)
+        Dim ret As Boolean
+        Try
+            ret = GetLastInputInfo(lInputInfo)
+        Catch ex As TypeLoadException
+            ' No user32 or no GetLastInputInfo in it (Mono off Windows): the call counts as failed.
+        End Try
         If ret Then
             ' Both counts are milliseconds since system start, so a TickCount of 90000 with dwTime
             ' 60000 gives 30 seconds idle.

@@ -27,6 +27,10 @@ Public Class passwords
         Next i
     End Sub
     Private Sub loadUsers()
+        Me.lstUsers.Items.Clear()
+        For i As Integer = 0 To DraviNiaMod.cy.org(Me.ox).grp(Me.gx).nur - 1
+            Me.lstUsers.Items.Add(DraviNiaMod.cy.org(Me.ox).grp(Me.gx).usr(i).usr)
+        Next i
     End Sub
     ''' <summary>
     ''' ox and gx are row indexes. og and gp are the names sent to the service and stay Nothing

@@ -1,6 +1,7 @@
 Option Strict Off
 Option Explicit On
 
+Imports Transactions = DraviNia.EVVETIX.Transactions
 
 Namespace BELSAVIK
     

@@ -602,6 +602,7 @@ Namespace EVVETIX
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type VenueStatus exists nowhere in the tree (see README)
     ''' <summary>
     ''' Outcome of GetVenueStatus, handed over as a VenueStatus.
     ''' </summary>
@@ -625,6 +626,7 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' Outcome of GetDateSummary, handed over as a DateSummary.
@@ -650,6 +652,7 @@ Namespace EVVETIX
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type VenueSummary exists nowhere in the tree (see README)
     ''' <summary>
     ''' Outcome of GetVenueSummary, handed over as a VenueSummary.
     ''' </summary>
@@ -673,7 +676,9 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
+#If False Then ' Left out of the build: Result type cashTransfer exists nowhere in the tree (see README)
     ''' <summary>
     ''' Outcome of GetTransferlog. It is handed over as a single cashTransfer value, not a list.
     ''' </summary>
@@ -697,7 +702,9 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
+#If False Then ' Left out of the build: Result type SoccerResults exists nowhere in the tree (see README)
     ''' <summary>
     ''' Outcome of GetSoccerResults, handed over as SoccerResults.
     ''' </summary>
@@ -721,7 +728,9 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
+#If False Then ' Left out of the build: Result type Taxes exists nowhere in the tree (see README)
     ''' <summary>
     ''' Outcome of GetTaxes, handed over as Taxes.
     ''' </summary>
@@ -745,6 +754,7 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' Outcome of GetTransactionsDatBtm, handed over as Transactions.
@@ -867,6 +877,7 @@ Namespace EVVETIX
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type CashFlow exists nowhere in the tree (see README)
     ''' <summary>
     ''' Outcome of GetCashFlow, handed over as CashFlow.
     ''' </summary>
@@ -890,6 +901,7 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' Outcome of BalanceGalvatec. Although the name reads as an action, its answer is Transactions.
@@ -964,6 +976,7 @@ Namespace EVVETIX
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type DayReport exists nowhere in the tree (see README)
     ''' <summary>
     ''' Outcome of GetDayReport, handed over as a DayReport.
     ''' </summary>
@@ -987,6 +1000,7 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' Outcome of GetAvailablePrograms. The list comes back as one string, and any splitting is
@@ -1038,6 +1052,7 @@ Namespace EVVETIX
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type RaceProgram exists nowhere in the tree (see README)
     ''' <summary>
     ''' Outcome of GetRaceProgram, handed over as a RaceProgram.
     ''' </summary>
@@ -1061,6 +1076,7 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' Outcome of getAccountPin, handed over as an AccPin.

@@ -6,6 +6,7 @@ Imports System.ComponentModel
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports DraviNia.wsSOLVARA
 
 Namespace EVVETIX
     
@@ -52,8 +53,10 @@ Namespace EVVETIX
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
     Public Delegate Sub tellerAddCompletedEventHandler(ByVal sender As Object, ByVal e As tellerAddCompletedEventArgs)
 
+#If False Then ' Left out of the build: tellerChangePasswordCompletedEventArgs exists nowhere in the tree
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
     Public Delegate Sub tellerChangePasswordCompletedEventHandler(ByVal sender As Object, ByVal e As tellerChangePasswordCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
     Public Delegate Sub tellerDeleteCompletedEventHandler(ByVal sender As Object, ByVal e As tellerDeleteCompletedEventArgs)
@@ -178,8 +181,10 @@ Namespace post
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GETInedaCompletedEventHandler(ByVal sender As Object, ByVal e As GETInedaCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetBelsavikControlCompletedEventArgs is left out (Result type BelsavikCtl exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetBelsavikControlCompletedEventHandler(ByVal sender As Object, ByVal e As GetBelsavikControlCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetBalanceCompletedEventHandler(ByVal sender As Object, ByVal e As GetBalanceCompletedEventArgs)
@@ -206,8 +211,10 @@ Namespace post
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetCIDTransactionsCompletedEventHandler(ByVal sender As Object, ByVal e As GetCIDTransactionsCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetCashFlowCompletedEventArgs is left out (Result type CashFlow exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetCashFlowCompletedEventHandler(ByVal sender As Object, ByVal e As GetCashFlowCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetCashReportCompletedEventHandler(ByVal sender As Object, ByVal e As GetCashReportCompletedEventArgs)
@@ -228,8 +235,10 @@ Namespace post
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetDateSummaryCompletedEventHandler(ByVal sender As Object, ByVal e As GetDateSummaryCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetDayReportCompletedEventArgs is left out (Result type DayReport exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetDayReportCompletedEventHandler(ByVal sender As Object, ByVal e As GetDayReportCompletedEventArgs)
+#End If
 
     ''' <summary>
     ''' GetEditTransactions and oblanixGetEditTransactions are likewise separate events with separate
@@ -244,8 +253,10 @@ Namespace post
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetFilePathCompletedEventHandler(ByVal sender As Object, ByVal e As GetFilePathCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetGroupCompletedEventArgs is left out (Result type Group exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetGroupCompletedEventHandler(ByVal sender As Object, ByVal e As GetGroupCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetJobRecordCompletedEventHandler(ByVal sender As Object, ByVal e As GetJobRecordCompletedEventArgs)
@@ -271,8 +282,10 @@ Namespace post
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetProgramDefinitionCompletedEventHandler(ByVal sender As Object, ByVal e As GetProgramDefinitionCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetRaceProgramCompletedEventArgs is left out (Result type RaceProgram exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetRaceProgramCompletedEventHandler(ByVal sender As Object, ByVal e As GetRaceProgramCompletedEventArgs)
+#End If
 
     ''' <summary>
     ''' GetRaceResult, GetResults and callRaceResults each have their own event and argument type.
@@ -284,17 +297,23 @@ Namespace post
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetRacesCompletedEventHandler(ByVal sender As Object, ByVal e As GetRacesCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetRacesPoolsCompletedEventArgs is left out (Result type RacesPools exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetRacesPoolsCompletedEventHandler(ByVal sender As Object, ByVal e As GetRacesPoolsCompletedEventArgs)
+#End If
 
+#If False Then ' Left out of the build: its GetResultsCompletedEventArgs is left out (Result type RaceResults exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetResultsCompletedEventHandler(ByVal sender As Object, ByVal e As GetResultsCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetRunnerCompletedEventHandler(ByVal sender As Object, ByVal e As GetRunnerCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetRunnersCompletedEventArgs is left out (Result type Runners exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetRunnersCompletedEventHandler(ByVal sender As Object, ByVal e As GetRunnersCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetScratchesCompletedEventHandler(ByVal sender As Object, ByVal e As GetScratchesCompletedEventArgs)
@@ -302,14 +321,18 @@ Namespace post
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetSewFeeReportCompletedEventHandler(ByVal sender As Object, ByVal e As GetSewFeeReportCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetSoccerResultsCompletedEventArgs is left out (Result type SoccerResults exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetSoccerResultsCompletedEventHandler(ByVal sender As Object, ByVal e As GetSoccerResultsCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetVallaTorCompletedEventHandler(ByVal sender As Object, ByVal e As GetVallaTorCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetTaxesCompletedEventArgs is left out (Result type Taxes exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetTaxesCompletedEventHandler(ByVal sender As Object, ByVal e As GetTaxesCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetTerminalLidCompletedEventHandler(ByVal sender As Object, ByVal e As GetTerminalLidCompletedEventArgs)
@@ -326,8 +349,10 @@ Namespace post
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetTickerCompletedEventHandler(ByVal sender As Object, ByVal e As GetTickerCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetToteCompletedEventArgs is left out (Result type Tote exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetToteCompletedEventHandler(ByVal sender As Object, ByVal e As GetToteCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetTrackCompletedEventHandler(ByVal sender As Object, ByVal e As GetTrackCompletedEventArgs)
@@ -338,8 +363,10 @@ Namespace post
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetTracksStatusCompletedEventHandler(ByVal sender As Object, ByVal e As GetTracksStatusCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetTransactionsAuditCompletedEventArgs is left out (Result type TransactionsAudit exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetTransactionsAuditCompletedEventHandler(ByVal sender As Object, ByVal e As GetTransactionsAuditCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetTransactionsCompletedEventHandler(ByVal sender As Object, ByVal e As GetTransactionsCompletedEventArgs)
@@ -347,17 +374,25 @@ Namespace post
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetTransactionsDatBtmCompletedEventHandler(ByVal sender As Object, ByVal e As GetTransactionsDatBtmCompletedEventArgs)
 
+#If False Then ' Left out of the build: its GetTransferlogCompletedEventArgs is left out (Result type cashTransfer exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetTransferlogCompletedEventHandler(ByVal sender As Object, ByVal e As GetTransferlogCompletedEventArgs)
+#End If
 
+#If False Then ' Left out of the build: its GetVBetsCompletedEventArgs is left out (Result type VBets exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetVBetsCompletedEventHandler(ByVal sender As Object, ByVal e As GetVBetsCompletedEventArgs)
+#End If
 
+#If False Then ' Left out of the build: its GetVenueStatusCompletedEventArgs is left out (Result type VenueStatus exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetVenueStatusCompletedEventHandler(ByVal sender As Object, ByVal e As GetVenueStatusCompletedEventArgs)
+#End If
 
+#If False Then ' Left out of the build: its GetVenueSummaryCompletedEventArgs is left out (Result type VenueSummary exists nowhere in the tree)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetVenueSummaryCompletedEventHandler(ByVal sender As Object, ByVal e As GetVenueSummaryCompletedEventArgs)
+#End If
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
     Public Delegate Sub GetVideoListCompletedEventHandler(ByVal sender As Object, ByVal e As GetVideoListCompletedEventArgs)

@@ -8,6 +8,7 @@ Imports System.Xml.Serialization
 
 Namespace EVVETIX
 
+#If False Then ' Left out of the build: Result type BelsavikCtl exists nowhere in the tree (see README)
     ''' <summary>
     ''' Wraps the outcome of one asynchronous GetBelsavikControl call: either the service reply, or the
     ''' error or cancellation that stopped it. The other CompletedEventArgs classes below work the
@@ -50,6 +51,7 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' Completion data for GetTrack, whose Result is a Tracks record.
@@ -268,6 +270,7 @@ Namespace EVVETIX
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type Runners exists nowhere in the tree (see README)
     ''' <summary>
     ''' GetRunners and GetRunnersByDate both yield a Runners record.
     ''' </summary>
@@ -291,7 +294,9 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
+#If False Then ' Left out of the build: Result type Runners exists nowhere in the tree (see README)
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -312,6 +317,7 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -381,6 +387,7 @@ Namespace EVVETIX
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type Tote exists nowhere in the tree (see README)
     ''' <summary>
     ''' Completion data for GetTote, whose Result is a Tote record.
     ''' </summary>
@@ -404,7 +411,9 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
+#If False Then ' Left out of the build: Result type Group exists nowhere in the tree (see README)
     ''' <summary>
     ''' Completion data for GetGroup, whose Result is a Group record.
     ''' </summary>
@@ -428,6 +437,7 @@ Namespace EVVETIX
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' GetTerminalRecord returns a single Terminal. GetTerminals, below, returns the Terminals type

@@ -85,7 +85,7 @@ Public Class raceinfo
     ''' <summary>
     ''' ent is Nothing when the reply has no ent elements, so check it before iterating.
     ''' </summary>
-    Private entField() As runnersinfo
+    Private entField() As runnerinfo
 
     ''' <summary>
     ''' Setters store the value as given, with no checks on length, format or range.
@@ -342,11 +342,11 @@ Public Class raceinfo
         End Set
     End Property
 
-    Public Property ent() As runnersinfo()
+    Public Property ent() As runnerinfo()
         Get
             Return Me.entField
         End Get
-        Set(value As runnersinfo())
+        Set(value As runnerinfo())
             Me.entField = value
         End Set
     End Property

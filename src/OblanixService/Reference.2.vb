@@ -10,6 +10,10 @@ Imports System.Xml.Serialization
 
 Namespace OblanixService
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
+    Public Delegate Sub getCustomerCustomerCouponsCompletedEventHandler(ByVal sender As Object, ByVal e As getCustomerCustomerCouponsCompletedEventArgs)
+
     ''' <summary>
     ''' Carries a finished coupons call back to its handler. The two classes below differ only in
     ''' which call they report.
@@ -43,6 +47,10 @@ Namespace OblanixService
         End Property
     End Class
 
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
+    Public Delegate Sub getCustomerRegisterCompletedEventHandler(ByVal sender As Object, ByVal e As getCustomerRegisterCompletedEventArgs)
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -64,6 +72,10 @@ Namespace OblanixService
             End Get
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
+    Public Delegate Sub getCustomerBatchFilesCompletedEventHandler(ByVal sender As Object, ByVal e As getCustomerBatchFilesCompletedEventArgs)
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _

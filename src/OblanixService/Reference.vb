@@ -394,6 +394,10 @@ Namespace OblanixService
         End Function
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
+    Public Delegate Sub sendBetFileCompletedEventHandler(ByVal sender As Object, ByVal e As sendBetFileCompletedEventArgs)
+    
     ''' <summary>
     ''' This carries the outcome of sendBetFileAsync to the sendBetFileCompleted handlers. The reply
     ''' string is read through Result.
@@ -426,6 +430,10 @@ Namespace OblanixService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
+    Public Delegate Sub getBatchStatusCompletedEventHandler(ByVal sender As Object, ByVal e As getBatchStatusCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -449,6 +457,10 @@ Namespace OblanixService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
+    Public Delegate Sub getOpenRaceCardsCompletedEventHandler(ByVal sender As Object, ByVal e As getOpenRaceCardsCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -471,6 +483,10 @@ Namespace OblanixService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0")>  _
+    Public Delegate Sub getAccountBalanceCompletedEventHandler(ByVal sender As Object, ByVal e As getAccountBalanceCompletedEventArgs)
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _

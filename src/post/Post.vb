@@ -1,5 +1,6 @@
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
+Imports DraviNia.EVVETIX
 
 Namespace post
 

@@ -7,6 +7,7 @@ Imports System.Diagnostics
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports DraviNia.EVVETIX
 
 Namespace post
     
@@ -980,6 +981,7 @@ Namespace post
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type BelsavikCtl exists nowhere in the tree (see README)
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
@@ -1004,6 +1006,7 @@ Namespace post
             End Get
         End Property
     End Class
+#End If
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1070,12 +1073,12 @@ Namespace post
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As Tracks
+        Public ReadOnly Property Result() As EVVETIX.Tracks
             Get
                 Me.RaiseExceptionIfNecessary
                 ' Element 0 is returned as the Tracks object it holds, and Nothing passes through
                 ' unchanged.
-                Return CType(Me.results(0),Tracks)
+                Return CType(Me.results(0),EVVETIX.Tracks)
             End Get
         End Property
     End Class

@@ -2,6 +2,7 @@ Imports System
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports DraviNia.wsSOLVARA
 
 Namespace post
     

@@ -1,3 +1,5 @@
+Imports runExtended = DraviNia.EVVETIX.runExtended
+
 Namespace solvara
 
 <Global.System.Serializable(),  _

@@ -8,6 +8,7 @@ Imports System.Diagnostics
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports DraviNia.EVVETIX
 
 Namespace wsSOLVARA
     
@@ -91,6 +92,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type Tote exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of one background GetTote call, and Result gives a Tote.
     ''' </summary>
@@ -114,7 +116,9 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
+#If False Then ' Left out of the build: Result type Group exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of one background GetGroup call, and Result gives a Group.
     ''' </summary>
@@ -138,6 +142,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' This holds the outcome of one background GetTerminalRecord call, and Result gives a
@@ -485,6 +490,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type RaceResults exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of GetResults, and Result gives a RaceResults collection type, which
     ''' is not the single RaceResult that GetRaceResult gives.
@@ -509,7 +515,9 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
+#If False Then ' Left out of the build: Result type SoccerResults exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of GetSoccerResults, and Result gives a SoccerResults object.
     ''' </summary>
@@ -533,6 +541,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' This holds the outcome of GetRaceResult, and Result gives one RaceResult.
@@ -657,6 +666,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type VenueStatus exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of GetVenueStatus, and Result gives a VenueStatus.
     ''' </summary>
@@ -680,6 +690,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' This holds the outcome of GetDateSummary, and Result gives a DateSummary.
@@ -705,6 +716,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type VenueSummary exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of GetVenueSummary, and Result gives a VenueSummary.
     ''' </summary>
@@ -728,7 +740,9 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
+#If False Then ' Left out of the build: Result type cashTransfer exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of GetTransferlog, and Result gives a cashTransfer.
     ''' </summary>
@@ -752,7 +766,9 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
+#If False Then ' Left out of the build: Result type Taxes exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of GetTaxes, and Result gives a Taxes object.
     ''' </summary>
@@ -776,6 +792,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' This holds the outcome of oblanixQueueStatus. Result gives a DataSet that is shared across
@@ -826,6 +843,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type VBets exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of GetVBets, and Result gives a VBets object.
     ''' </summary>
@@ -849,6 +867,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' This holds the outcome of GetTransactionsDatBtm, and Result gives a Transactions object.
@@ -898,6 +917,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type TransactionsAudit exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of GetTransactionsAudit. Result gives a TransactionsAudit, not
     ''' Transactions.
@@ -922,6 +942,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' This holds the outcome of GetCIDTransactions, and Result gives a Transactions object.
@@ -971,6 +992,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type CashFlow exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of GetCashFlow, and Result gives a CashFlow.
     ''' </summary>
@@ -994,6 +1016,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' This holds the outcome of BalanceGalvatec, and Result gives a Transactions object.
@@ -1068,6 +1091,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type DayReport exists nowhere in the tree (see README)
     ''' <summary>
     ''' This holds the outcome of GetDayReport, and Result gives a DayReport.
     ''' </summary>
@@ -1091,6 +1115,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     ''' <summary>
     ''' This holds the outcome of GetPoolsReport. Result gives a PoolsReport, not the Pools object

@@ -7,6 +7,7 @@ Imports System.Diagnostics
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports DraviNia.EVVETIX
 
 Namespace wsSOLVARA
     
@@ -152,6 +153,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type RaceProgram exists nowhere in the tree (see README)
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2556.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -176,6 +178,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -192,12 +195,12 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As AccPin
+        Public ReadOnly Property Result() As EVVETIX.AccPin
             Get
                 Me.RaiseExceptionIfNecessary
                 ' Every read of Result from these args returns the same AccPin instance from slot
                 ' 0, so a change made to it is seen by later reads.
-                Return CType(Me.results(0),AccPin)
+                Return CType(Me.results(0),EVVETIX.AccPin)
             End Get
         End Property
     End Class

@@ -8,6 +8,8 @@ Imports System.Diagnostics
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports DraviNia.EVVETIX
+Imports TerminalShop = DraviNia.post.TerminalShop
 
 Namespace wsSOLVARA
     
@@ -187,12 +189,12 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As balance
+        Public ReadOnly Property Result() As EVVETIX.balance
             Get
                 Me.RaiseExceptionIfNecessary
                 ' Nothing passes through the cast, so callers must test the balance for Nothing
                 ' before using its members.
-                Return CType(Me.results(0),balance)
+                Return CType(Me.results(0),EVVETIX.balance)
             End Get
         End Property
     End Class
@@ -484,11 +486,11 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As balance
+        Public ReadOnly Property Result() As EVVETIX.balance
             Get
                 Me.RaiseExceptionIfNecessary
                 ' Nothing passes through the cast, so test for it before using the balance.
-                Return CType(Me.results(0),balance)
+                Return CType(Me.results(0),EVVETIX.balance)
             End Get
         End Property
     End Class
@@ -511,10 +513,10 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As balance
+        Public ReadOnly Property Result() As EVVETIX.balance
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),balance)
+                Return CType(Me.results(0),EVVETIX.balance)
             End Get
         End Property
     End Class

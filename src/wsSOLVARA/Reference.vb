@@ -2,6 +2,7 @@ Imports System.ComponentModel
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
+Imports DraviNia.EVVETIX
 
 Namespace wsSOLVARA
     
@@ -1320,6 +1321,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type BelsavikCtl exists nowhere in the tree (see README)
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2556.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1343,6 +1345,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2556.0"),  _
@@ -1407,11 +1410,11 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As Tracks
+        Public ReadOnly Property Result() As EVVETIX.Tracks
             Get
                 Me.RaiseExceptionIfNecessary
                 ' GetTrack, GetTracksStatus and GetTracks all return the same Tracks type.
-                Return CType(Me.results(0),Tracks)
+                Return CType(Me.results(0),EVVETIX.Tracks)
             End Get
         End Property
     End Class
@@ -1483,12 +1486,12 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As Tracks
+        Public ReadOnly Property Result() As EVVETIX.Tracks
             Get
                 Me.RaiseExceptionIfNecessary
                 ' GetTracksStatus returns Tracks, the same type as GetTrack and GetTracks, while
                 ' setTracksStatus returns an Integer.
-                Return CType(Me.results(0),Tracks)
+                Return CType(Me.results(0),EVVETIX.Tracks)
             End Get
         End Property
     End Class
@@ -1508,15 +1511,16 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As Tracks
+        Public ReadOnly Property Result() As EVVETIX.Tracks
             Get
                 Me.RaiseExceptionIfNecessary
                 ' CType throws InvalidCastException if element 0 is not a Tracks.
-                Return CType(Me.results(0),Tracks)
+                Return CType(Me.results(0),EVVETIX.Tracks)
             End Get
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type RacesPools exists nowhere in the tree (see README)
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2556.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1540,6 +1544,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2556.0"),  _
@@ -1565,6 +1570,7 @@ Namespace wsSOLVARA
         End Property
     End Class
     
+#If False Then ' Left out of the build: Result type Runners exists nowhere in the tree (see README)
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2556.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1588,6 +1594,7 @@ Namespace wsSOLVARA
             End Get
         End Property
     End Class
+#End If
     
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.2556.0"),  _

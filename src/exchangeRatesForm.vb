@@ -1,0 +1,59 @@
+Public Class exchangeRatesForm
+    ''' <summary>
+    ''' Fills the boxes from the selected organization (odx). exz, exy and exr are the rates of the
+    ''' LOCAL, SOURCE and US DOLLAR report modes.
+    ''' </summary>
+    Public Sub loadRates()
+        labError.Text = Nothing
+        With cy.org(odx)
+            labOrg.Text = .org
+            txtExc.Text = .exc
+            txtExt.Text = .ext
+            txtExz.Text = .exz.ToString
+            txtExy.Text = .exy.ToString
+            txtExr.Text = .exr.ToString
+        End With
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        labError.Text = Nothing
+        Dim z, y, r As Single
+        If txtExc.Text.Trim = "" Or txtExt.Text.Trim = "" Or Not Single.TryParse(txtExz.Text, z) Or Not Single.TryParse(txtExy.Text, y) Or Not Single.TryParse(txtExr.Text, r) Then
+            labError.Text = "ENTER BOTH SYMBOLS AND ALL RATES"
+            Exit Sub
+        End If
+        Try
+            Dim o As String = cy.org(odx).org
+            Dim rts As String = wsd.SetExcSymbol(o, txtExc.Text.Trim)
+            If rts = "success" Then rts = wsd.SetExtSymbol(o, txtExt.Text.Trim)
+            If rts = "success" Then rts = wsd.SetLocalRate(o, z)
+            If rts = "success" Then rts = wsd.SetBaseRate(o, y)
+            If rts = "success" Then rts = wsd.SetOrgRate(o, r)
+            If rts <> "success" Then
+                labError.Text = rts
+                Exit Sub
+            End If
+            ' The main window reads the rates from cy and from the globals that selecting an
+            ' organization sets.
+            cy = wsd.GetCommunity(CmyName)
+            exc = cy.org(odx).exc
+            exz = cy.org(odx).exz
+            exr = cy.org(odx).exr
+            For Each f As DraviNiaMain In Application.OpenForms.OfType(Of DraviNiaMain)()
+                f.labCurrency.Text = exc
+            Next
+            loadRates()
+            labError.Text = "RATES SAVED"
+        Catch ex As Exception
+            labError.Text = ex.Message
+        End Try
+    End Sub
+
+    Private Sub exchangeRatesForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' The main window keeps one instance and shows it again, so the user's close only hides it.
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Hide()
+        End If
+    End Sub
+End Class

@@ -1,0 +1,107 @@
+' Stand-in for the racing hub web service (ws<CMY>.asmx on <cmy>.racinghub.example, wsPOST.asmx on
+' post.racinghub.example, ws<CMY>.asmx on <cmy>.terminals.example) and the report service
+' (wsBELSAVIK.asmx and the PDFs on pdf.reports.example): no real hub is reachable, so this console
+' program answers their SOAP 1.1 calls from its Store. Clients reach it through http_proxy.
+Option Strict Off
+Option Explicit On
+Option Infer On
+
+Imports System.IO
+Imports System.Net
+Imports System.Text
+Imports System.Xml.Linq
+Imports System.Xml.Serialization
+Imports EV = DraviNia.EVVETIX
+
+Public Class Program
+    Shared ReadOnly S As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
+
+    ''' <summary>Arguments: [port] [seed file]; or HUB_PORT and HUB_SEED. Defaults 8091 and seed.xml beside the exe.</summary>
+    Public Shared Sub Main(ByVal args As String())
+        Dim port As String = If(args.Length > 0, args(0), If(Environment.GetEnvironmentVariable("HUB_PORT"), "8091"))
+        Dim seed As String = If(args.Length > 1, args(1), If(Environment.GetEnvironmentVariable("HUB_SEED"),
+                                Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "seed.xml")))
+        Dim st = Store.Load(seed)
+        Dim hub As New Hub(st)
+        Dim http As New HttpListener()
+        ' Requests come through the proxy with absolute URLs for any host, so the prefix takes every host;
+        ' requests from other machines are refused below.
+        http.Prefixes.Add("http://+:" & port & "/")
+        http.Start()
+        Console.WriteLine("hub stand-in on 127.0.0.1:" & port & ", seed " & seed)
+        Do
+            Dim c = http.GetContext()
+            Try
+                Serve(c, st, hub)
+            Catch ex As Exception
+                Console.WriteLine("ERROR " & ex.Message)
+            End Try
+            Try : c.Response.Close() : Catch : End Try
+        Loop
+    End Sub
+
+    Shared Sub Serve(ByVal c As HttpListenerContext, ByVal st As Store, ByVal hub As Hub)
+        Dim rq = c.Request
+        If Not IPAddress.IsLoopback(rq.RemoteEndPoint.Address) Then
+            c.Response.StatusCode = 403 : Return
+        End If
+        Dim host = rq.Url.Host.ToLowerInvariant()
+        Dim pth = rq.Url.AbsolutePath
+        If rq.HttpMethod = "GET" Then
+            Dim data As Byte() = Nothing
+            If Not st.Files.TryGetValue(pth, data) AndAlso st.FileRoot IsNot Nothing Then
+                Dim f = Path.Combine(st.FileRoot, Uri.UnescapeDataString(pth).TrimStart("/"c))
+                If Path.GetFullPath(f).StartsWith(Path.GetFullPath(st.FileRoot)) AndAlso File.Exists(f) Then data = File.ReadAllBytes(f)
+            End If
+            Console.WriteLine("GET " & host & pth & If(data Is Nothing, " 404", ""))
+            If data Is Nothing Then c.Response.StatusCode = 404 : Return
+            c.Response.ContentType = If(pth.EndsWith(".pdf", StringComparison.OrdinalIgnoreCase), "application/pdf", "application/octet-stream")
+            c.Response.ContentLength64 = data.Length
+            c.Response.OutputStream.Write(data, 0, data.Length)
+            Return
+        End If
+
+        Dim call1 = XDocument.Load(rq.InputStream).Root.Element(S + "Body").Elements().First()
+        Dim op = call1.Name.LocalName
+        Dim ns As XNamespace = call1.Name.Namespace
+        Dim a = call1.Elements().ToArray()
+        Dim result As Object = Nothing
+        Dim rtype As Type = Nothing
+        Try
+            If host.StartsWith("pdf.reports.") Then
+                result = New ReportService(st).Answer(op, a.Select(Function(x) x.Value).ToArray())
+            Else
+                ' ws<NAME>.asmx names the community; wsPOST.asmx is POST mode. The host must agree.
+                Dim name = Path.GetFileNameWithoutExtension(pth)
+                If name.StartsWith("ws", StringComparison.OrdinalIgnoreCase) Then name = name.Substring(2)
+                If Not host.StartsWith(name.ToLowerInvariant() & ".") Then name = ""
+                result = hub.Answer(name.ToUpperInvariant(), op, a)
+                Dim m = GetType(EV.Service1).GetMethod(op)
+                If m IsNot Nothing AndAlso m.ReturnType Is GetType(Object) Then rtype = GetType(Object)
+            End If
+        Catch ex As Exception
+            Fault(c, "soap:Server", op & ": " & ex.Message) : Return
+        End Try
+        Console.WriteLine("POST " & host & pth & " " & op & "(" & String.Join(", ", a.Select(Function(x) x.Value)) & ")" & If(result Is Nothing, " UNKNOWN", ""))
+        If result Is Nothing Then Fault(c, "soap:Client", "Unknown method " & op) : Return
+
+        Dim ser As New XmlSerializer(If(rtype, result.GetType()), New XmlRootAttribute(op & "Result") With {.Namespace = ns.NamespaceName})
+        Dim inner As New XDocument()
+        Using w = inner.CreateWriter() : ser.Serialize(w, result) : End Using
+        Send(c, 200, New XElement(ns + (op & "Response"), inner.Root))
+    End Sub
+
+    Shared Sub Fault(ByVal c As HttpListenerContext, ByVal code As String, ByVal text As String)
+        Console.WriteLine("FAULT " & text)
+        Send(c, 500, New XElement(S + "Fault", New XElement("faultcode", code), New XElement("faultstring", text)))
+    End Sub
+
+    Shared Sub Send(ByVal c As HttpListenerContext, ByVal status As Integer, ByVal body As XElement)
+        Dim env As New XElement(S + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", S.NamespaceName), New XElement(S + "Body", body))
+        Dim bytes = New UTF8Encoding(False).GetBytes("<?xml version=""1.0"" encoding=""utf-8""?>" & env.ToString(SaveOptions.DisableFormatting))
+        c.Response.StatusCode = status
+        c.Response.ContentType = "text/xml; charset=utf-8"
+        c.Response.ContentLength64 = bytes.Length
+        c.Response.OutputStream.Write(bytes, 0, bytes.Length)
+    End Sub
+End Class
