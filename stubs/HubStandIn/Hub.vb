@@ -7,7 +7,6 @@ Option Infer On
 
 Imports System.Data
 Imports System.Xml.Linq
-Imports System.Xml.Serialization
 Imports EV = DraviNia.EVVETIX
 
 Public Class Hub
@@ -109,7 +108,7 @@ Public Class Hub
     End Function
     Private Function Obj(Of T)(ByVal n As Integer) As T
         Dim x = a(n)
-        Dim ser As New XmlSerializer(GetType(T), New XmlRootAttribute(x.Name.LocalName) With {.Namespace = x.Name.NamespaceName})
+        Dim ser = Program.Serializer(GetType(T), x.Name.LocalName, x.Name.NamespaceName)
         Using r = x.CreateReader()
             Return CType(ser.Deserialize(r), T)
         End Using
@@ -149,11 +148,6 @@ Public Class Hub
             r.bal = Store.Money(ac.bal) : r.balUS = Store.Money(ac.balUS)
         End If
         Return r
-    End Function
-
-    Private Function Users(ByVal org As String, ByVal grp As String) As List(Of EV.usrinfo)
-        Dim g = st.FindGroup(cy, org, grp)
-        Return If(g Is Nothing, Nothing, g.usr.ToList())
     End Function
 
     Private Function FindUser(ByVal org As String, ByVal grp As String, ByVal user As String) As EV.usrinfo
@@ -658,7 +652,7 @@ Public Class Hub
     Public Function tellersAvailable(ByVal cmy As String, ByVal org As String, ByVal grp As String) As EV.Tellers
         If cy Is Nothing Then Return New EV.Tellers With {.exm = "COMMUNITY NOT FOUND", .tel = New EV.TellerTotals() {}}
         Dim l = st.Tellers.FindAll(Function(t) Same(t.cmy, cy.cmy) AndAlso Same(t.org, org) AndAlso (grp = "" OrElse Same(t.grp, grp))) _
-            .Select(Function(t, n) New EV.TellerTotals With {.exm = OK, .idx = n + 1, .tlr = t.tlr, .nam = t.usr, .atm = t.dtm, .act = If(t.lid > 0, 1, 0), .lid = t.lid}).ToArray()
+            .Select(Function(t, n) New EV.TellerTotals With {.exm = OK, .idx = n + 1, .tlr = t.tlr, .nam = t.usr, .atm = t.dtm, .act = If(t.flg = 1, 1, 0), .flg = t.flg, .lid = t.lid}).ToArray()
         Return New EV.Tellers With {.exm = OK, .ntl = l.Length, .tel = l}
     End Function
 
@@ -669,14 +663,14 @@ Public Class Hub
         If t.lid = 0 Then Return New EV.Terminal With {.exm = "NO VENUE SET UP FOR " & user}
         Dim v = Ven(t.lid)
         If v Is Nothing Then Return New EV.Terminal With {.exm = "LID NOT FOUND " & t.lid}
-        t.locked = False
+        t.flg = 1
         Return New EV.Terminal With {.exm = OK, .lid = t.lid, .ven = v.ven.ven, .flg = v.ven.flg}
     End Function
 
     Public Function tellerLock(ByVal user As String, ByVal cmy As String, ByVal org As String, ByVal grp As String) As String
         Dim t = Teller(user, org, grp)
         If t Is Nothing Then Return "TELLER NOT FOUND " & user
-        t.locked = True
+        t.flg = 2
         Return OK
     End Function
 

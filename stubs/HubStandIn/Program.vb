@@ -85,11 +85,24 @@ Public Class Program
         Console.WriteLine("POST " & host & pth & " " & op & "(" & String.Join(", ", a.Select(Function(x) x.Value)) & ")" & If(result Is Nothing, " UNKNOWN", ""))
         If result Is Nothing Then Fault(c, "soap:Client", "Unknown method " & op) : Return
 
-        Dim ser As New XmlSerializer(If(rtype, result.GetType()), New XmlRootAttribute(op & "Result") With {.Namespace = ns.NamespaceName})
+        Dim ser = Serializer(If(rtype, result.GetType()), op & "Result", ns.NamespaceName)
         Dim inner As New XDocument()
         Using w = inner.CreateWriter() : ser.Serialize(w, result) : End Using
         Send(c, 200, New XElement(ns + (op & "Response"), inner.Root))
     End Sub
+
+    Shared ReadOnly serializers As New Dictionary(Of String, XmlSerializer)
+
+    ''' <summary>An XmlSerializer for type t under root element {ns}root, made once (each new one with a root builds an assembly).</summary>
+    Public Shared Function Serializer(ByVal t As Type, ByVal root As String, ByVal ns As String) As XmlSerializer
+        Dim key = t.FullName & "|" & root & "|" & ns
+        Dim ser As XmlSerializer = Nothing
+        If Not serializers.TryGetValue(key, ser) Then
+            ser = New XmlSerializer(t, New XmlRootAttribute(root) With {.Namespace = ns})
+            serializers(key) = ser
+        End If
+        Return ser
+    End Function
 
     Shared Sub Fault(ByVal c As HttpListenerContext, ByVal code As String, ByVal text As String)
         Console.WriteLine("FAULT " & text)

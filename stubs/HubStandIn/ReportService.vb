@@ -72,7 +72,7 @@ Public Class ReportService
             Case "makeTellerVenueReportPDF" : Return Totals("TELLER VENUE REPORT", "TELLER", tix, AddressOf TellerKey)
             Case "makeTaxesPDF"
                 Return Build("TAX REPORT", {"VENUE (LID)", "TICKETS", "SALES", "PAID", "SALES TAX", "WIN TAX"},
-                             Grouped(tix, AddressOf VenKey, Function(t) t.amt, Function(t) t.pay, Function(t) t.stx, Function(t) t.wtx))
+                             Grouped(tix, AddressOf VenKey, Function(t) t.amt, Function(t) t.pay, Function(t) Tax(t, True), Function(t) Tax(t, False)))
             Case "makeTransactionsPDF" : Return TicketList("TRANSACTIONS", tix)
             Case "makeTellerTransactionsPDF" : Return TicketList("TELLER TRANSACTIONS", tix)
             Case "makeBetViewPDF" : Return TicketList("BET VIEW", tix)
@@ -115,6 +115,13 @@ Public Class ReportService
         Dim o = st.FindOrg(c, t.org)
         Dim r As Double = If(o Is Nothing, 1, If(mode = 1, o.exz, If(mode = 2, o.exr, 1)))
         Return If(r = 0, 1, r)
+    End Function
+
+    ''' <summary>A ticket's sales tax (stx) or win tax (wtx); when not stored, sales times the group's sxx or paid times its exx.</summary>
+    Function Tax(ByVal t As EV.transactioninfo, ByVal sale As Boolean) As Double
+        If If(sale, t.stx, t.wtx) <> 0 Then Return If(sale, t.stx, t.wtx)
+        Dim g = st.FindGroup(c, t.org, t.grp)
+        Return If(g Is Nothing, 0, Math.Round(If(sale, t.amt * g.sxx, t.pay * g.exx), 2))
     End Function
 
     Shared Function VenKey(ByVal t As EV.transactioninfo) As String

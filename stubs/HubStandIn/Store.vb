@@ -56,14 +56,40 @@ Public Class Store
         If Not String.IsNullOrEmpty(s.baseDate) Then
             s.RollDates(CInt((Date.Today - Date.Parse(s.baseDate, Inv)).TotalDays))
         End If
+        ' What the seed leaves out is filled from where it belongs: a venue's org/grp from its group
+        ' (Recount), its pin map from its acc/pin, a ticket's community/venue/currency/rate from its lid, its track
+        ' name/sig/sport from its tid, a result row's track name from its tid.
         For Each c In s.Communities
             s.Recount(c)
             For Each v In s.Venues(c)
                 Dim a = s.Account(v.ven.lid)
                 If a.acc Is Nothing Then a.acc = v.ven.acc
                 If a.pin Is Nothing Then a.pin = v.ven.pin
-                v.ven.bal = a.bal
+                v.ven.pcc = a.acc : v.ven.ppn = a.pin : v.ven.bal = a.bal
             Next
+        Next
+        For Each t In s.Tickets
+            Dim v = s.FindVenue(t.lid)
+            Dim k = s.Tracks.Find(Function(x) x.tid = t.tid)
+            If v IsNot Nothing Then
+                If t.cmy Is Nothing Then t.cmy = v.cmy.cmy
+                If t.org Is Nothing Then t.org = v.org.org
+                If t.grp Is Nothing Then t.grp = v.grp.grp
+                If t.ven Is Nothing Then t.ven = v.ven.ven
+                If t.cur Is Nothing Then t.cur = v.org.exc
+                If t.exr = 0 Then t.exr = v.org.exr
+            End If
+            If t.vns Is Nothing Then t.vns = t.ven
+            If t.ldx = 0 Then t.ldx = t.lid
+            If k IsNot Nothing Then
+                If t.trk Is Nothing Then t.trk = k.trk
+                If t.sig Is Nothing Then t.sig = k.sig
+                If t.spt Is Nothing Then t.spt = k.spt
+            End If
+        Next
+        For Each r In s.Results
+            Dim k = s.Tracks.Find(Function(x) x.tid = r.tid)
+            If k IsNot Nothing Then r.res.ForEach(Sub(x) If x.trk Is Nothing Then x.trk = k.trk)
         Next
         Return s
     End Function
@@ -165,6 +191,7 @@ Public Class Store
                 If g.ven Is Nothing Then g.ven = New EV.veninfo() {}
                 If g.usr Is Nothing Then g.usr = New EV.usrinfo() {}
                 g.org = o.org
+                For Each v In g.ven : v.org = o.org : v.grp = g.grp : Next
                 g.nvn = g.ven.Length
                 g.nur = g.usr.Length
             Next
@@ -245,9 +272,9 @@ Public Class TellerRow
     <XmlAttribute> Public grp As String
     <XmlAttribute> Public tlr As Integer
     <XmlAttribute> Public mgr As String
-    ''' <summary>The terminal set up for the teller (tellerSetupVenue) and whether the teller is locked.</summary>
+    ''' <summary>The terminal set up for the teller (tellerSetupVenue); flg 0 not started, 1 started (tellerStart), 2 locked (tellerLock).</summary>
     <XmlAttribute> Public lid As Long
-    <XmlAttribute> Public locked As Boolean
+    <XmlAttribute> Public flg As Integer
 End Class
 
 ''' <summary>The result of one race (tid, dat, rac): res() holds 5 win/place/show rows, then the exotics.</summary>
