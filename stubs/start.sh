@@ -8,7 +8,7 @@ bash stubs/mariadb.sh || echo "MariaDB did not start; only the Oblanix form need
 bash stubs/printer.sh || echo "no PDF printer; only the print previews need it" >&2
 bash stubs/hub.sh start || exit 1
 trap 'bash stubs/hub.sh stop' EXIT
-export http_proxy=http://127.0.0.1:8091 MONO_IOMAP=all PATH="$PWD/stubs/bin:$PATH"
+export http_proxy=http://127.0.0.1:8091 MONO_IOMAP=all PATH="$PWD/stubs/viewer:$PATH"
 if [ -n "$DISPLAY" ]; then
   mono src/bin/Debug/net48/DraviNia.exe
 else
