@@ -5,7 +5,6 @@
 ''' that ticks inside the dialog's own message loop.
 ''' </summary>
 Public Module Dialogs
-    Public Const Proxy As String = "http://127.0.0.1:8091"
     Private WithEvents tmr As New Timer With {.Interval = 50}
     Private answers As New Queue(Of Action(Of Form))
     Public Seen As New List(Of String)
