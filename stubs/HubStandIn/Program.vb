@@ -64,7 +64,9 @@ Public Class Program
         Dim call1 = XDocument.Load(rq.InputStream).Root.Element(S + "Body").Elements().First()
         Dim op = call1.Name.LocalName
         Dim ns As XNamespace = call1.Name.Namespace
-        Dim a = call1.Elements().ToArray()
+        ' Arguments are lined up by the client method's parameter names: the proxy leaves out a Nothing string.
+        Dim m = If(GetType(EV.Service1).GetMethod(op), GetType(DraviNia.BELSAVIK.Service1).GetMethod(op))
+        Dim a = If(m Is Nothing, call1.Elements().ToArray(), m.GetParameters().Select(Function(p) If(call1.Element(ns + p.Name), New XElement(ns + p.Name))).ToArray())
         Dim result As Object = Nothing
         Dim rtype As Type = Nothing
         Try
@@ -76,7 +78,6 @@ Public Class Program
                 If name.StartsWith("ws", StringComparison.OrdinalIgnoreCase) Then name = name.Substring(2)
                 If Not host.StartsWith(name.ToLowerInvariant() & ".") Then name = ""
                 result = hub.Answer(name.ToUpperInvariant(), op, a)
-                Dim m = GetType(EV.Service1).GetMethod(op)
                 If m IsNot Nothing AndAlso m.ReturnType Is GetType(Object) Then rtype = GetType(Object)
             End If
         Catch ex As Exception
