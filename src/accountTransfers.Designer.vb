@@ -421,7 +421,7 @@ Partial Class accountTransfers
         Me.lstOrg.Location = New System.Drawing.Point(12, 39)
         Me.lstOrg.Name = "lstOrg"
         Me.lstOrg.Size = New System.Drawing.Size(168, 182)
-        Me.lstOrg.Sorted = True
+        Me.lstOrg.Sorted = False
         Me.lstOrg.TabIndex = 442
         '
         'lstGrp
@@ -434,7 +434,7 @@ Partial Class accountTransfers
         Me.lstGrp.Location = New System.Drawing.Point(12, 343)
         Me.lstGrp.Name = "lstGrp"
         Me.lstGrp.Size = New System.Drawing.Size(168, 407)
-        Me.lstGrp.Sorted = True
+        Me.lstGrp.Sorted = False
         Me.lstGrp.TabIndex = 443
         '
         'btnGroup

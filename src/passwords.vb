@@ -281,11 +281,11 @@ Public Class passwords
         Dim msg As String = ""
         If Not String.IsNullOrEmpty(u) Then
             Dim dtm As String = Now.ToString("yyyy-MM-dd HH:mm:ss")
-            Dim exist As Boolean = DraviNiaMod.wsd.tellerExists(u.Trim, DraviNiaMod.cmy, DraviNiaMod.org, g)
+            Dim exist As Boolean = DraviNiaMod.wsd.tellerExists(u.Trim, DraviNiaMod.cmy, Me.og, g)
             If exist Then
                 Me.labError.Text = "TELLER ALREADY ADDED"
             Else
-                msg = DraviNiaMod.wsd.tellerAdd(u, p, dtm, DraviNiaMod.cmy, DraviNiaMod.org, g, 0, DraviNiaMod.manager)
+                msg = DraviNiaMod.wsd.tellerAdd(u, p, dtm, DraviNiaMod.cmy, Me.og, g, 0, DraviNiaMod.manager)
                 If msg = "success" Then
                 End If
             End If
