@@ -249,8 +249,7 @@ Partial Public Class DraviNiaMain
             End If
             With nfo
                 .cdt = Date.Now.ToString("yyyy-MM-dd")
-                ' "hh" is a 12-hour clock with no AM/PM marker, so 14:05 is stored as 02:05.
-                .ctm = Date.Now.ToString("hh:mm")
+                .ctm = Date.Now.ToString("HH:mm")
                 .flg = flg
                 .ldx = tx.trx(stx).lid
                 .vns = tx.trx(stx).ven
