@@ -10,7 +10,7 @@ bash stubs/printer.sh || exit 1
 bash stubs/hub.sh start || exit 1
 trap 'bash stubs/hub.sh stop' EXIT
 log=$(mktemp)
-http_proxy=http://127.0.0.1:8091 MONO_IOMAP=all PDF_VIEWER=true PATH="$PWD/stubs/viewer:$PATH" xvfb-run -a dotnet test tests/DraviNia.Tests/DraviNia.Tests.vbproj --no-build 2>&1 | tee "$log"; rc=$?
+http_proxy=http://127.0.0.1:8091 MONO_IOMAP=all PDF_VIEWER=true PATH="$PWD/stubs/viewer:$PATH" timeout 1800 xvfb-run -a dotnet test tests/DraviNia.Tests/DraviNia.Tests.vbproj --no-build 2>&1 | tee "$log"; rc=$?
 sum=$(grep -E '^(Passed|Failed)! ' "$log" | tail -1)
 if [ -n "$sum" ]; then
   p=$(sed -E 's/.*Passed: *([0-9]+).*/\1/' <<<"$sum"); f=$(sed -E 's/.*Failed: *([0-9]+).*/\1/' <<<"$sum")
