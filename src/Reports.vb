@@ -39,7 +39,7 @@ Public Class PrintReport
     Dim ar As EVVETIX.BetReply = New EVVETIX.BetReply
     Dim br As EVVETIX.transactioninfo = New EVVETIX.transactioninfo
     Dim cs As EVVETIX.DateSummary = New EVVETIX.DateSummary
-    Dim sw As EVVETIX.FeeReport = New EVVETIX.FeeReport
+    Dim sw As post.FeeReport = New post.FeeReport
     Dim vx As EVVETIX.Vouchers = New EVVETIX.Vouchers
     Dim doc As PrintDocument
     Dim pvd As PrintPreviewDialog

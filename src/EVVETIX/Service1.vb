@@ -321,9 +321,9 @@ Namespace EVVETIX
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetSewFeeReport", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-        Public Function GetSewFeeReport(ByVal org As String, ByVal grp As String, ByVal lid As Long, ByVal sDt As String, ByVal eDt As String) As FeeReport
+        Public Function GetSewFeeReport(ByVal org As String, ByVal grp As String, ByVal lid As Long, ByVal sDt As String, ByVal eDt As String) As post.FeeReport
             Dim results() As Object = Me.Invoke("GetSewFeeReport", New Object() {org, grp, lid, sDt, eDt})
-            Return CType(results(0),FeeReport)
+            Return CType(results(0),post.FeeReport)
         End Function
     End Class
 End Namespace

@@ -492,15 +492,15 @@ Public Class Hub
     End Function
 
     ''' <summary>Stakes by bet type, tote tickets (it) and virtual ones (spt "V", vt); rates are the organization's uv1 (it), uv2 (vt), uv3 (fee).</summary>
-    Public Function GetSewFeeReport(ByVal org As String, ByVal grp As String, ByVal lid As Long, ByVal sDt As String, ByVal eDt As String) As EV.FeeReport
+    Public Function GetSewFeeReport(ByVal org As String, ByVal grp As String, ByVal lid As Long, ByVal sDt As String, ByVal eDt As String) As DraviNia.post.FeeReport
         Dim o = st.FindOrg(cy, org)
-        If o Is Nothing Then Return New EV.FeeReport With {.exm = "ORGANIZATION NOT FOUND " & org}
+        If o Is Nothing Then Return New DraviNia.post.FeeReport With {.exm = "ORGANIZATION NOT FOUND " & org}
         Dim l = Tickets(lid, org, grp, sDt, eDt).FindAll(Function(t) Not Same(t.sts, "Cancel"))
-        Dim it = l.Where(Function(t) t.spt <> "V").GroupBy(Function(t) t.tps).Select(Function(g) New EV.itInfo With {.tps = g.Key, .tpl = g.First().txt,
+        Dim it = l.Where(Function(t) t.spt <> "V").GroupBy(Function(t) t.tps).Select(Function(g) New DraviNia.post.itInfo With {.tps = g.Key, .tpl = g.First().txt,
             .cur = If(g.First().cur, o.exc), .itDol = g.Sum(Function(t) t.amt), .itSek = Math.Round(g.Sum(Function(t) t.amt * If(t.exr = 0, 1, t.exr)), 2)}).ToArray()
-        Dim vt = l.Where(Function(t) t.spt = "V").GroupBy(Function(t) t.tps).Select(Function(g) New EV.vtInfo With {.tps = g.Key, .tpl = g.First().txt,
+        Dim vt = l.Where(Function(t) t.spt = "V").GroupBy(Function(t) t.tps).Select(Function(g) New DraviNia.post.vtInfo With {.tps = g.Key, .tpl = g.First().txt,
             .cur = If(g.First().cur, o.exc), .vtDol = g.Sum(Function(t) t.amt), .vtSek = Math.Round(g.Sum(Function(t) t.amt * If(t.exr = 0, 1, t.exr)), 2)}).ToArray()
-        Dim r As New EV.FeeReport With {.exm = OK, .sdt = Day(sDt), .edt = Day(eDt), .nts = it.Length + vt.Length, .itp = it, .vtp = vt,
+        Dim r As New DraviNia.post.FeeReport With {.exm = OK, .sdt = Day(sDt), .edt = Day(eDt), .nts = it.Length + vt.Length, .itp = it, .vtp = vt,
             .itComRate = o.uv1, .vtComRate = o.uv2, .feeRate = o.uv3, .exchange = o.exr,
             .itDolTotal = it.Sum(Function(x) x.itDol), .itSekTotal = it.Sum(Function(x) x.itSek),
             .vtDolTotal = vt.Sum(Function(x) x.vtDol), .vtSekTotal = vt.Sum(Function(x) x.vtSek),
