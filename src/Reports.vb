@@ -41,6 +41,11 @@ Public Class PrintReport
     Dim cs As EVVETIX.DateSummary = New EVVETIX.DateSummary
     Dim sw As post.FeeReport = New post.FeeReport
     Dim vx As EVVETIX.Vouchers = New EVVETIX.Vouchers
+#If False Then ' Left out of the build: solvara.Taxes, VenueSummary and DayReport exist nowhere in the tree, and nothing reads these fields
+    Dim ex As solvara.Taxes = New solvara.Taxes
+    Dim vs As solvara.VenueSummary = New solvara.VenueSummary
+    Dim pp As solvara.DayReport = New solvara.DayReport
+#End If
     Dim doc As PrintDocument
     Dim pvd As PrintPreviewDialog
     Dim MaxPage As Integer = 0
