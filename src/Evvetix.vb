@@ -59,6 +59,6 @@ Public Module DraviNiaMod
     End Function
 
     Public Sub PlaySimpleSound()
-        Media.SystemSounds.Beep.Play()
+        Console.Beep()
     End Sub
 End Module

@@ -14,6 +14,7 @@ http_proxy=http://127.0.0.1:8091 MONO_IOMAP=all PDF_VIEWER=true PATH="$PWD/stubs
 sum=$(grep -E '^(Passed|Failed)! ' "$log" | tail -1)
 if [ -n "$sum" ]; then
   p=$(sed -E 's/.*Passed: *([0-9]+).*/\1/' <<<"$sum"); f=$(sed -E 's/.*Failed: *([0-9]+).*/\1/' <<<"$sum")
+  if grep -q "Test Run Aborted" "$log"; then f=$((f + 1)); rc=1; fi
   echo "$p passed, $f failed"
 else
   echo "0 passed, 1 failed"; rc=1
