@@ -38,7 +38,8 @@ Public Class Calendar
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        ' Under ShowDialog, closing without a result returns Cancel.
+        ' Under ShowDialog, CANCEL returns Cancel; Mono would keep the result of the previous OK.
+        DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
        
     End Sub

@@ -429,6 +429,7 @@ Partial Public Class DraviNiaMain
 
                 If Not qes.message(0, "DraviNia, LOGIN", "ENTER   COMMUNITY NAME") Then
                     Me.Close()
+                    Exit Sub
                 End If
 
                 cmy = qes.commOut.ToUpper

@@ -70,6 +70,7 @@ Partial Public Class DraviNiaMain
             exc = cy.org(odx).exc
             exz = cy.org(odx).exz
             exr = cy.org(odx).exr
+            exy = cy.org(odx).exy
             labCurrency.Text = exc
             ' The current mode is applied again to refresh the report button for the new
             ' organization.

@@ -335,6 +335,7 @@ Partial Public Class DraviNiaMain
             End If
             rat = New ResetTerminals
             rat.ShowDialog(Me)
+            If vdx > -1 Then SelectVenue()
         Catch exp As Exception
             displayErrorMessage(exp.Message)
         End Try
@@ -434,11 +435,11 @@ Partial Public Class DraviNiaMain
         For Each timp In lstTransactions.SelectedItems
             ser = Long.Parse(timp)
             DisplayBet()
-            If qes.message(4, "CANCEL TICKET", "CANCEL " & lstTransactions.SelectedItem) = True Then
+            If qes.message(4, "CANCEL TICKET", "CANCEL " & timp) = True Then
                 trx = New EVVETIX.transactioninfo
                 ' This position only matches tx.trx while the list still holds the items from the
                 ' last fetch, added in tx.trx order.
-                tn = lstTransactions.Items.IndexOf(lstTransactions.SelectedItem)
+                tn = lstTransactions.Items.IndexOf(timp)
                 trx = wsd.GetBetStatus(tx.trx(tn).lid, 0, tx.trx(tn).ven, tx.trx(tn).dat, timp, True)
                 If trx.exm <> "success" Then
                     qes.message(3, "CANCEL TICKET", trx.exm)

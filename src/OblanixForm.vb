@@ -349,7 +349,10 @@ Public Class OblanixForm
         Dim r = cal.ShowDialog(Me)
         If r = DialogResult.OK Then
             pnt = New PrintReport
-            sDt = cal.sDate : eDt = cal.eDate : pnt.PrintOblanixTransactionDate() : DraviNiaMain.resetStartEndDate()
+            sDt = cal.sDate
+            eDt = cal.eDate
+            pnt.PrintOblanixTransactionDate()
+            DraviNiaMain.resetStartEndDate()
         End If
 
     End Sub

@@ -34,14 +34,14 @@ Public Class PrintReport
     Dim f16 As System.Drawing.Font = New System.Drawing.Font("Ariel", 16, FontStyle.Bold, GraphicsUnit.Point)
     Dim f18 As System.Drawing.Font = New System.Drawing.Font("Ariel", 18, FontStyle.Bold, GraphicsUnit.Point)
 
-    Dim ta As EVVETIX.Transactions = New EVVETIX.Transactions
     Dim tx As EVVETIX.Transactions = New EVVETIX.Transactions
     Dim ar As EVVETIX.BetReply = New EVVETIX.BetReply
     Dim br As EVVETIX.transactioninfo = New EVVETIX.transactioninfo
     Dim cs As EVVETIX.DateSummary = New EVVETIX.DateSummary
     Dim sw As post.FeeReport = New post.FeeReport
     Dim vx As EVVETIX.Vouchers = New EVVETIX.Vouchers
-#If False Then ' Left out of the build: solvara.Taxes, VenueSummary and DayReport exist nowhere in the tree, and nothing reads these fields
+#If False Then ' Left out of the build: solvara.TransactionsAudit, Taxes, VenueSummary and DayReport exist nowhere in the tree, and nothing reads these fields
+    Dim ta As solvara.TransactionsAudit = New solvara.TransactionsAudit
     Dim ex As solvara.Taxes = New solvara.Taxes
     Dim vs As solvara.VenueSummary = New solvara.VenueSummary
     Dim pp As solvara.DayReport = New solvara.DayReport

@@ -36,6 +36,8 @@ Public Class ResetTerminals
         End If
         Try
             labError.Text = wsd.SetTerminalFlag(CLng(lstTerminals.SelectedItems(0).Text), f)
+            ' The main window's venue boxes read the flags from cy.
+            If labError.Text = "success" Then cy = wsd.GetCommunity(CmyName)
             loadTerminals()
         Catch ex As Exception
             labError.Text = ex.Message

@@ -1,4 +1,7 @@
 Public Class exchangeRatesForm
+    ''' <summary>The organization that loadRates showed; SAVE writes to it, whatever the main window shows now.</summary>
+    Private o As String
+
     ''' <summary>
     ''' Fills the boxes from the selected organization (odx). exz, exy and exr are the rates of the
     ''' LOCAL, SOURCE and US DOLLAR report modes.
@@ -7,6 +10,7 @@ Public Class exchangeRatesForm
         labError.Text = Nothing
         With cy.org(odx)
             labOrg.Text = .org
+            o = .org
             txtExc.Text = .exc
             txtExt.Text = .ext
             txtExz.Text = .exz.ToString
@@ -23,7 +27,6 @@ Public Class exchangeRatesForm
             Exit Sub
         End If
         Try
-            Dim o As String = cy.org(odx).org
             Dim rts As String = wsd.SetExcSymbol(o, txtExc.Text.Trim)
             If rts = "success" Then rts = wsd.SetExtSymbol(o, txtExt.Text.Trim)
             If rts = "success" Then rts = wsd.SetLocalRate(o, z)
@@ -39,10 +42,10 @@ Public Class exchangeRatesForm
             exc = cy.org(odx).exc
             exz = cy.org(odx).exz
             exr = cy.org(odx).exr
+            exy = cy.org(odx).exy
             For Each f As DraviNiaMain In Application.OpenForms.OfType(Of DraviNiaMain)()
                 f.labCurrency.Text = exc
             Next
-            loadRates()
             labError.Text = "RATES SAVED"
         Catch ex As Exception
             labError.Text = ex.Message

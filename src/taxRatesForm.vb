@@ -1,4 +1,7 @@
 Public Class taxRatesForm
+    ''' <summary>The organization and group that loadRates showed; SAVE writes to them, whatever the main window shows now.</summary>
+    Private o, g As String
+
     ''' <summary>
     ''' Fills the boxes from the selected group (odx, gdx).
     ''' </summary>
@@ -6,6 +9,8 @@ Public Class taxRatesForm
         labError.Text = Nothing
         With cy.org(odx).grp(gdx)
             labGrp.Text = .grp
+            o = cy.org(odx).org
+            g = .grp
             txtExx.Text = .exx.ToString
             txtSxx.Text = .sxx.ToString
         End With
@@ -19,8 +24,6 @@ Public Class taxRatesForm
             Exit Sub
         End If
         Try
-            Dim o As String = cy.org(odx).org
-            Dim g As String = cy.org(odx).grp(gdx).grp
             Dim rts As String = wsd.SetWinTaxFactor(o, g, x)
             If rts = "success" Then rts = wsd.SetSaleTaxFactor(o, g, s)
             If rts <> "success" Then
@@ -30,7 +33,6 @@ Public Class taxRatesForm
             ' exx is the global that selecting a group sets from cy.
             cy = wsd.GetCommunity(CmyName)
             exx = cy.org(odx).grp(gdx).exx
-            loadRates()
             labError.Text = "TAX RATES SAVED"
         Catch ex As Exception
             labError.Text = ex.Message

@@ -77,7 +77,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
         Public Property saveCmyPassword() As Boolean
             Get
                 Return CType(Me("saveCmyPassword"), Boolean)
@@ -87,7 +87,7 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
         Public Property saveUserPassword() As Boolean
             Get
                 Return CType(Me("saveUserPassword"), Boolean)

@@ -1073,12 +1073,12 @@ Namespace post
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As EVVETIX.Tracks
+        Public ReadOnly Property Result() As Tracks
             Get
                 Me.RaiseExceptionIfNecessary
                 ' Element 0 is returned as the Tracks object it holds, and Nothing passes through
                 ' unchanged.
-                Return CType(Me.results(0),EVVETIX.Tracks)
+                Return CType(Me.results(0),Tracks)
             End Get
         End Property
     End Class

@@ -195,12 +195,12 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As EVVETIX.AccPin
+        Public ReadOnly Property Result() As AccPin
             Get
                 Me.RaiseExceptionIfNecessary
                 ' Every read of Result from these args returns the same AccPin instance from slot
                 ' 0, so a change made to it is seen by later reads.
-                Return CType(Me.results(0),EVVETIX.AccPin)
+                Return CType(Me.results(0),AccPin)
             End Get
         End Property
     End Class

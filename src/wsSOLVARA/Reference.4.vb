@@ -189,12 +189,12 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As EVVETIX.balance
+        Public ReadOnly Property Result() As balance
             Get
                 Me.RaiseExceptionIfNecessary
                 ' Nothing passes through the cast, so callers must test the balance for Nothing
                 ' before using its members.
-                Return CType(Me.results(0),EVVETIX.balance)
+                Return CType(Me.results(0),balance)
             End Get
         End Property
     End Class
@@ -486,11 +486,11 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As EVVETIX.balance
+        Public ReadOnly Property Result() As balance
             Get
                 Me.RaiseExceptionIfNecessary
                 ' Nothing passes through the cast, so test for it before using the balance.
-                Return CType(Me.results(0),EVVETIX.balance)
+                Return CType(Me.results(0),balance)
             End Get
         End Property
     End Class
@@ -513,10 +513,10 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As EVVETIX.balance
+        Public ReadOnly Property Result() As balance
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),EVVETIX.balance)
+                Return CType(Me.results(0),balance)
             End Get
         End Property
     End Class

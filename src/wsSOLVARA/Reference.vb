@@ -1410,11 +1410,11 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As EVVETIX.Tracks
+        Public ReadOnly Property Result() As Tracks
             Get
                 Me.RaiseExceptionIfNecessary
                 ' GetTrack, GetTracksStatus and GetTracks all return the same Tracks type.
-                Return CType(Me.results(0),EVVETIX.Tracks)
+                Return CType(Me.results(0),Tracks)
             End Get
         End Property
     End Class
@@ -1486,12 +1486,12 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As EVVETIX.Tracks
+        Public ReadOnly Property Result() As Tracks
             Get
                 Me.RaiseExceptionIfNecessary
                 ' GetTracksStatus returns Tracks, the same type as GetTrack and GetTracks, while
                 ' setTracksStatus returns an Integer.
-                Return CType(Me.results(0),EVVETIX.Tracks)
+                Return CType(Me.results(0),Tracks)
             End Get
         End Property
     End Class
@@ -1511,11 +1511,11 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        Public ReadOnly Property Result() As EVVETIX.Tracks
+        Public ReadOnly Property Result() As Tracks
             Get
                 Me.RaiseExceptionIfNecessary
                 ' CType throws InvalidCastException if element 0 is not a Tracks.
-                Return CType(Me.results(0),EVVETIX.Tracks)
+                Return CType(Me.results(0),Tracks)
             End Get
         End Property
     End Class

@@ -5,7 +5,6 @@ Option Strict Off
 Option Explicit On
 Option Infer On
 
-Imports System.Data
 Imports System.Xml.Linq
 Imports EV = DraviNia.EVVETIX
 
@@ -32,7 +31,7 @@ Public Class Hub
             cy = st.FindCommunity(name)
         End If
         Select Case op
-            Case "GetCommunity" : Return GetCommunity(S(0))
+            Case "GetCommunity" : Return If(name = "POST", PostCommunity(S(0)), GetCommunity(S(0)))
             Case "GetUserStatus" : Return GetUserStatus(S(0), S(1))
             Case "GetTracks" : Return GetTracks(L(0))
             Case "GetTrack" : Return GetTrack(S(0))
@@ -60,8 +59,6 @@ Public Class Hub
             Case "lstBetStatus" : Return lstBetStatus(S(0))
             Case "GetBetStatus" : Return GetBetStatus(L(0), I(1), S(2), S(3), S(4), B(5))
             Case "GetEditTransactions" : Return GetEditTransactions(L(0), S(1), S(2), S(3), S(4), S(5), S(6), I(7), I(8), S(9))
-            Case "getJackpot" : Return getJackpot()
-            Case "putJackpot" : Return putJackpot(Obj(Of DataSet)(0))
             Case "GetLoginPassword" : Return GetLoginPassword(S(0), S(1), S(2), S(3))
             Case "AddLoginPassword" : Return AddLoginPassword(S(0), S(1), S(2), S(3), S(4), S(5), I(6))
             Case "SetLoginPassword" : Return SetLoginPassword(S(0), S(1), S(2), S(3), S(4))
@@ -71,10 +68,7 @@ Public Class Hub
             Case "tellerAdd" : Return tellerAdd(S(0), S(1), S(2), S(3), S(4), S(5), I(6), S(7))
             Case "tellerDelete" : Return tellerDelete(S(0), S(1), S(2), S(3), S(4), I(5), S(6))
             Case "oblanixDateSummary" : Return oblanixDateSummary(L(0), S(1), S(2), S(3), S(4), B(5))
-            Case "oblanixTransactions" : Return oblanixTransactions(L(0), S(1), S(2), S(3), S(4))
             Case "GetVoucherReport" : Return GetVoucherReport(S(0), S(1), L(2), S(3), S(4))
-            Case "BalanceGalvatec" : Return BalanceGalvatec(S(0), S(1), L(2), S(3), S(4))
-            Case "GetSewFeeReport" : Return GetSewFeeReport(S(0), S(1), L(2), S(3), S(4))
             Case "SendMessage" : Return SendMessage(S(0), S(1), S(2), L(3), S(4))
             Case "GetTerminals" : Return GetTerminals(S(0), S(1))
             Case "SetTerminalFlag" : Return SetTerminalFlag(L(0), I(1))
@@ -168,10 +162,6 @@ Public Class Hub
         Return New EV.Transactions With {.exm = If(cy Is Nothing, "COMMUNITY NOT FOUND", OK), .ntx = l.Count, .trx = l.ToArray()}
     End Function
 
-    Private Function Cmd(ByVal nam As String, ByVal txt As String, Optional ByVal answer As String = OK) As String
-        st.LogCommand(If(cy Is Nothing, "", cy.cmy), nam, txt)
-        Return answer
-    End Function
 #End Region
 
 #Region "community and login"
@@ -181,6 +171,14 @@ Public Class Hub
         st.Recount(c)
         c.exm = OK
         Return c
+    End Function
+
+    ''' <summary>The POST server is another server: it answers the community with its own POST password.</summary>
+    Public Function PostCommunity(ByVal cmy As String) As EV.Community
+        Dim c = GetCommunity(cmy)
+        Dim p = st.PostLogins.Find(Function(x) String.Equals(x.cmy, cmy, StringComparison.OrdinalIgnoreCase))
+        If c.exm <> OK Or p Is Nothing Then Return New EV.Community With {.exm = "COMMUNITY NOT FOUND " & cmy, .cmy = cmy, .org = New EV.orginfo() {}}
+        Return New EV.Community With {.exm = OK, .hub = c.hub, .cmy = c.cmy, .pwd = p.pwd, .sys = c.sys, .web = c.web, .nav = c.nav, .nog = c.nog, .org = c.org}
     End Function
 
     ''' <summary>User login (AFC, AFK): the user name is matched without case, the password exactly.</summary>
@@ -242,7 +240,7 @@ Public Class Hub
             k.flg = 2
         Next
         If t.crc <= rac AndAlso rac < t.nrs Then t.crc = rac + 1
-        Return Cmd("notifyRaceOfficial", tid & " race " & rac)
+        Return OK
     End Function
 
     ''' <summary>Reloads a track: its current race goes back to the first race without an official result.</summary>
@@ -253,7 +251,7 @@ Public Class Hub
         Do While t.crc < t.nrs AndAlso st.Results.Exists(Function(z) Same(z.tid, tid) AndAlso z.dat = t.dat AndAlso z.rac = t.crc AndAlso z.official)
             t.crc += 1
         Loop
-        Return Cmd("ResetProgram", tid)
+        Return OK
     End Function
 #End Region
 
@@ -395,22 +393,22 @@ Public Class Hub
     End Function
 #End Region
 
-#Region "terminal and tote commands (recorded in the store's command log)"
+#Region "terminal and tote commands"
     Public Function ResetTermialKeepAlive(ByVal lid As Long) As Object
         If Ven(lid) Is Nothing Then Return "LID NOT FOUND " & lid
-        Return Cmd("ResetTermialKeepAlive", lid.ToString())
+        Return OK
     End Function
 
     Public Function ResetCommunity(ByVal cmy As String, ByVal reg As String, ByVal flg As Boolean) As String
-        Return Cmd("ResetCommunity", cmy & " " & reg & " " & flg)
+        Return OK
     End Function
 
     Public Function setJobBalance() As String
-        Return Cmd("setJobBalance", "")
+        Return OK
     End Function
 
     Public Function SetupGWS(ByVal cmy As String) As String
-        Return Cmd("SetupGWS", cmy, "complete")
+        Return "complete"
     End Function
 #End Region
 
@@ -460,14 +458,6 @@ Public Class Hub
         Return t
     End Function
 
-    Public Function oblanixTransactions(ByVal lid As Long, ByVal org As String, ByVal grp As String, ByVal sDt As String, ByVal eDt As String) As EV.Transactions
-        Return Trx(Tickets(lid, org, grp, sDt, eDt))
-    End Function
-
-    Public Function BalanceGalvatec(ByVal org As String, ByVal grp As String, ByVal lid As Long, ByVal sDt As String, ByVal eDt As String) As EV.Transactions
-        Return Trx(Tickets(lid, org, grp, sDt, eDt))
-    End Function
-
     ''' <summary>Per-day totals of the tickets (amount, payout, refund, count, average stake).</summary>
     Public Function oblanixDateSummary(ByVal lid As Long, ByVal org As String, ByVal grp As String, ByVal sDt As String, ByVal eDt As String, ByVal inLocale As Boolean) As EV.DateSummary
         Dim l = Tickets(lid, org, grp, sDt, eDt)
@@ -489,47 +479,6 @@ Public Class Hub
                 .amt = g.Sum(Function(t) t.amt), .pay = g.Sum(Function(t) t.pay), .bal = ac.bal})
         Next
         Return New EV.Vouchers With {.exm = If(cy Is Nothing, "COMMUNITY NOT FOUND", OK), .nov = rows.Count, .vcr = rows.ToArray()}
-    End Function
-
-    ''' <summary>Stakes by bet type, tote tickets (it) and virtual ones (spt "V", vt); rates are the organization's uv1 (it), uv2 (vt), uv3 (fee).</summary>
-    Public Function GetSewFeeReport(ByVal org As String, ByVal grp As String, ByVal lid As Long, ByVal sDt As String, ByVal eDt As String) As DraviNia.post.FeeReport
-        Dim o = st.FindOrg(cy, org)
-        If o Is Nothing Then Return New DraviNia.post.FeeReport With {.exm = "ORGANIZATION NOT FOUND " & org}
-        Dim l = Tickets(lid, org, grp, sDt, eDt).FindAll(Function(t) Not Same(t.sts, "Cancel"))
-        Dim it = l.Where(Function(t) t.spt <> "V").GroupBy(Function(t) t.tps).Select(Function(g) New DraviNia.post.itInfo With {.tps = g.Key, .tpl = g.First().txt,
-            .cur = If(g.First().cur, o.exc), .itDol = g.Sum(Function(t) t.amt), .itSek = Math.Round(g.Sum(Function(t) t.amt * If(t.exr = 0, 1, t.exr)), 2)}).ToArray()
-        Dim vt = l.Where(Function(t) t.spt = "V").GroupBy(Function(t) t.tps).Select(Function(g) New DraviNia.post.vtInfo With {.tps = g.Key, .tpl = g.First().txt,
-            .cur = If(g.First().cur, o.exc), .vtDol = g.Sum(Function(t) t.amt), .vtSek = Math.Round(g.Sum(Function(t) t.amt * If(t.exr = 0, 1, t.exr)), 2)}).ToArray()
-        Dim r As New DraviNia.post.FeeReport With {.exm = OK, .sdt = Day(sDt), .edt = Day(eDt), .nts = it.Length + vt.Length, .itp = it, .vtp = vt,
-            .itComRate = o.uv1, .vtComRate = o.uv2, .feeRate = o.uv3, .exchange = o.exr,
-            .itDolTotal = it.Sum(Function(x) x.itDol), .itSekTotal = it.Sum(Function(x) x.itSek),
-            .vtDolTotal = vt.Sum(Function(x) x.vtDol), .vtSekTotal = vt.Sum(Function(x) x.vtSek),
-            .curMisMatch = l.Select(Function(t) If(t.cur, o.exc)).Distinct().Count() > 1}
-        r.itFeeSek = Math.Round(r.itSekTotal * r.itComRate, 2) : r.vtFeeSek = Math.Round(r.vtSekTotal * r.vtComRate, 2)
-        r.itFeeDol = Math.Round(r.itDolTotal * r.itComRate, 2) : r.vtFeeDol = Math.Round(r.vtDolTotal * r.vtComRate, 2)
-        Return r
-    End Function
-#End Region
-
-#Region "jackpots"
-    Public Function getJackpot() As DataSet
-        Dim ds As New DataSet("jackpots")
-        Dim t = ds.Tables.Add("jackpot")
-        t.Columns.Add("id", GetType(Integer)) : t.Columns.Add("pol", GetType(String)) : t.Columns.Add("nam", GetType(String))
-        t.Columns.Add("leg", GetType(Integer)) : t.Columns.Add("tid", GetType(String)) : t.Columns.Add("rac", GetType(Integer))
-        t.Columns.Add("amt", GetType(Double)) : t.Columns.Add("dat", GetType(String))
-        For Each j In st.Jackpots : t.Rows.Add(j.id, j.pol, j.nam, j.leg, j.tid, j.rac, j.amt, j.dat) : Next
-        Return ds
-    End Function
-
-    ''' <summary>Replaces the jackpot rows with the table sent (columns by name, as getJackpot gives them).</summary>
-    Public Function putJackpot(ByVal ds As DataSet) As String
-        If ds Is Nothing OrElse Not ds.Tables.Contains("jackpot") Then Return "NO JACKPOT TABLE"
-        Dim f = Function(r As DataRow, c As String) If(r.Table.Columns.Contains(c) AndAlso Not IsDBNull(r(c)), r(c), Nothing)
-        st.Jackpots = ds.Tables("jackpot").Rows.Cast(Of DataRow)().Select(Function(r) New JackpotRow With {
-            .id = CInt(If(f(r, "id"), 0)), .pol = CStr(f(r, "pol")), .nam = CStr(f(r, "nam")), .leg = CInt(If(f(r, "leg"), 0)),
-            .tid = CStr(f(r, "tid")), .rac = CInt(If(f(r, "rac"), 0)), .amt = CDbl(If(f(r, "amt"), 0)), .dat = CStr(f(r, "dat"))}).ToList()
-        Return OK
     End Function
 #End Region
 
@@ -606,7 +555,6 @@ Public Class Hub
 #Region "forms' calls: messages, terminals, rates, teller setup"
     Public Function SendMessage(ByVal cmy As String, ByVal org As String, ByVal grp As String, ByVal lid As Long, ByVal msg As String) As String
         If String.IsNullOrWhiteSpace(msg) Then Return "EMPTY MESSAGE"
-        st.Messages.Add(New LogRow With {.dtm = Store.Now(), .cmy = If(cy Is Nothing, cmy, cy.cmy), .org = org, .grp = grp, .lid = lid, .nam = "SendMessage", .txt = msg})
         Return OK
     End Function
 
@@ -615,12 +563,11 @@ Public Class Hub
         Return New EV.Terminals With {.exm = If(cy Is Nothing, "COMMUNITY NOT FOUND", OK), .ntm = l.Length, .trm = l}
     End Function
 
-    ''' <summary>Sets a terminal's flag (the venue's flg) and logs it.</summary>
+    ''' <summary>Sets a terminal's flag (the venue's flg).</summary>
     Public Function SetTerminalFlag(ByVal lid As Long, ByVal flg As Integer) As String
         Dim v = Ven(lid)
         If v Is Nothing Then Return "LID NOT FOUND " & lid
         v.ven.flg = flg
-        st.Flags.Add(New LogRow With {.dtm = Store.Now(), .cmy = cy.cmy, .org = v.org.org, .grp = v.grp.grp, .lid = lid, .nam = "flg", .txt = flg.ToString()})
         Return OK
     End Function
 

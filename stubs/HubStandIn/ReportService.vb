@@ -16,7 +16,7 @@ Public Class ReportService
     Shared seq As Integer
 
     ' What a call asked for; "" or 0 means all.
-    Dim mode As Integer, cmy As String, lid As Long, cid As Long, org As String = "", grp As String = "", ven As String = ""
+    Dim mode As Integer, cmy As String, lid As Long, org As String = "", grp As String = ""
     Dim sDt As String = "", eDt As String = ""
     Dim c As EV.Community
 
@@ -35,19 +35,11 @@ Public Class ReportService
                 Take(i(0), a(1), 0, a(2), a(3), a(4), a(5))
             Case "makeDayReportPDF", "makeVenueListPDF"
                 Take(i(0), a(2), i(1), a(3), a(4), If(a.Length > 6, a(5), ""), If(a.Length > 6, a(6), ""))
-            Case "makeCIDTransactionsPDF"
-                Take(i(0), a(1), 0, a(3), a(4), a(5), a(6)) : cid = i(2)
-            Case "makeEntriesPDF"
-                Take(0, a(0), 0, "", "", a(2), a(2))
             Case "makeOutsPDF"
                 Take(i(0), a(1), 0, a(2), "", a(3), a(4))
-            Case "makeTellerListReportPDF"
-                Take(i(0), a(1), 0, a(2), a(3), a(5), a(5)) : ven = a(4)
-            Case "makeTellerVenueReportPDF"
-                Take(i(0), a(1), 0, a(2), a(3), a(5), a(6)) : ven = a(4)
             Case "makeTransfersReportPDF"
                 Take(i(0), a(2), 0, a(3), a(4), a(5), a(6))
-            Case "makeBetViewPDF", "makeCashReportPDF", "makeCashSummaryPDF", "makeTaxesPDF", "makeTracksReportPDF",
+            Case "makeBetViewPDF", "makeCashReportPDF", "makeCashSummaryPDF", "makeTaxesPDF",
                  "makeTransactionsDatePDF", "makeTransactionsPDF", "makeTransactionsVenuePDF", "makeTellerTransactionsPDF",
                  "makeTransactionsDateRegionPDF"
                 Take(i(0), a(1), i(2), a(3), a(4), a(5), a(6))
@@ -68,19 +60,14 @@ Public Class ReportService
             Case "makeTransactionsDatePDF" : Return Totals("DATE SUMMARY", "DATE", tix, Function(t) t.dat)
             Case "makeTransactionsDateRegionPDF" : Return Totals("DATE SUMMARY BY REGION", "DATE / GROUP", tix, Function(t) t.dat & " / " & t.grp)
             Case "makeDayReportPDF" : Return Totals("DAY REPORT", "DATE / VENUE", tix, Function(t) t.dat & " / " & t.ven)
-            Case "makeTracksReportPDF" : Return Totals("TRACKS REPORT", "TRACK", tix, Function(t) t.tid & " " & t.trk)
-            Case "makeTellerVenueReportPDF" : Return Totals("TELLER VENUE REPORT", "TELLER", tix, AddressOf TellerKey)
             Case "makeTaxesPDF"
                 Return Build("TAX REPORT", {"VENUE (LID)", "TICKETS", "SALES", "PAID", "SALES TAX", "WIN TAX"},
                              Grouped(tix, AddressOf VenKey, Function(t) t.amt, Function(t) t.pay, Function(t) Tax(t, True), Function(t) Tax(t, False)))
             Case "makeTransactionsPDF" : Return TicketList("TRANSACTIONS", tix)
             Case "makeTellerTransactionsPDF" : Return TicketList("TELLER TRANSACTIONS", tix)
             Case "makeBetViewPDF" : Return TicketList("BET VIEW", tix)
-            Case "makeCIDTransactionsPDF" : Return TicketList("CID " & cid & " TRANSACTIONS", tix)
             ' Outs: winning tickets (a payout or a won flag) not yet cashed.
             Case "makeOutsPDF" : Return TicketList("OUTS", tix.FindAll(Function(t) (t.pay > 0 OrElse t.won > 0) AndAlso Not IsDate(t.cdt)))
-            Case "makeEntriesPDF" : Return Entries(a(1))
-            Case "makeTellerListReportPDF" : Return TellerList()
             Case "makeTransfersReportPDF" : Return TransferList(CInt(Val(a(1))))
             Case Else : Return VenueList(String.Equals(a(5), "true", StringComparison.OrdinalIgnoreCase))
         End Select
@@ -94,8 +81,6 @@ Public Class ReportService
     Function Selection() As String
         Dim s = "COMMUNITY " & cmy & "   ORG " & If(org = "", "ALL", org) & "   GROUP " & If(grp = "", "ALL", grp)
         If lid <> 0 Then s &= "   LID " & lid
-        If cid <> 0 Then s &= "   CID " & cid
-        If ven <> "" Then s &= "   VENUE " & ven
         If sDt <> "" Then s &= "   DATES " & sDt & " - " & eDt
         Return s & "   MODE " & mode & If(mode = 1, " LOCAL", If(mode = 2, " US$", " SOURCE"))
     End Function
@@ -103,7 +88,7 @@ Public Class ReportService
     ''' <summary>Tickets of the selection between sDt and eDt.</summary>
     Function Tickets() As List(Of EV.transactioninfo)
         Return st.TicketsOf(cmy, sDt, eDt).FindAll(Function(t) Match(t.org, org) AndAlso Match(t.grp, grp) _
-            AndAlso (lid = 0 OrElse t.lid = lid) AndAlso (cid = 0 OrElse t.cid = cid) AndAlso Match(t.ven, ven))
+            AndAlso (lid = 0 OrElse t.lid = lid))
     End Function
 
     Shared Function Match(ByVal v As String, ByVal want As String) As Boolean
@@ -173,27 +158,6 @@ Public Class ReportService
         Return Build(title, {"TICKET", "DATE TIME", "VENUE (LID)", "TELLER", "TRACK", "RACE", "BET", "AMOUNT", "PAID", "REFUND", "STATUS"}, rows)
     End Function
 
-    ''' <summary>The finishers of each race of track tid on sDt, from the race results.</summary>
-    Function Entries(ByVal tid As String) As String
-        Dim rows As New List(Of String())
-        For Each r In st.Results.FindAll(Function(x) Match(x.tid, tid) AndAlso x.dat = sDt).OrderBy(Function(x) x.rac)
-            For Each e In r.res
-                rows.Add({r.rac.ToString(), If(e.fin = 0, "", e.fin.ToString()), e.txt, If(e.nam, e.tpl), e.win, e.plc, e.shw, e.pay, If(r.official, "OFFICIAL", "")})
-            Next
-        Next
-        Return Build("ENTRIES " & tid, {"RACE", "FINISH", "NUMBER", "ENTRY / POOL", "WIN", "PLACE", "SHOW", "PAYS", "STATUS"}, rows)
-    End Function
-
-    ''' <summary>Tellers of the community, organization and group, with their tickets at ven on the day.</summary>
-    Function TellerList() As String
-        Dim tix = Tickets()
-        Dim rows = st.Tellers.FindAll(Function(u) Match(u.cmy, cmy) AndAlso Match(u.org, org) AndAlso Match(u.grp, grp)).Select(
-            Function(u) New String() {u.usr, u.org, u.grp, u.tlr.ToString(), u.dtm, u.mgr,
-                u.lid.ToString(), tix.Where(Function(t) Owns(u, t)).Count().ToString(),
-                Store.Money(tix.Where(Function(t) Owns(u, t)).Sum(Function(t) t.amt * Rate(t)))}).ToList()
-        Return Build("TELLER LIST", {"TELLER", "ORGANIZATION", "GROUP", "NUMBER", "SINCE", "MANAGER", "TERMINAL", "TICKETS", "SALES"}, rows)
-    End Function
-
     Function TransferList(ByVal xid As Integer) As String
         Dim rows = st.Transfers.FindAll(Function(x) Match(x.cmy, cmy) AndAlso Match(x.org, org) AndAlso Match(x.grp, grp) _
             AndAlso (xid = 0 OrElse x.xid = xid) AndAlso (sDt = "" OrElse String.CompareOrdinal(Left(x.dtm, 10), sDt) >= 0) _
@@ -219,7 +183,7 @@ Public Class ReportService
 
     ''' <summary>
     ''' Writes title, selection line and a table of head and rows into a new PDF, keeps it under
-    ''' /Cmy/<cmy>/<file> (and in FileRoot when set) and returns the file name; no rows gives an error text.
+    ''' /Cmy/<cmy>/<file> and returns the file name; no rows gives an error text.
     ''' </summary>
     Function Build(ByVal title As String, ByVal head As String(), ByVal rows As List(Of String())) As String
         If rows.Count = 0 Then Return "NO DATA FOR " & Selection()
@@ -240,10 +204,6 @@ Public Class ReportService
         doc.Add(tbl)
         doc.Close()
         st.Files("/Cmy/" & cmy & "/" & fn) = ms.ToArray()
-        If st.FileRoot IsNot Nothing Then
-            Directory.CreateDirectory(Path.Combine(st.FileRoot, "Cmy", cmy))
-            File.WriteAllBytes(Path.Combine(st.FileRoot, "Cmy", cmy, fn), st.Files("/Cmy/" & cmy & "/" & fn))
-        End If
         Return fn
     End Function
 End Class

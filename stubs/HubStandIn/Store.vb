@@ -1,10 +1,10 @@
 ' Stand-in for the racing hub's own data (communities, venue accounts, tellers, tracks, results,
-' tickets, jackpots and the logs of what was sent): no real hub is reachable, so this one store,
+' tickets and transfers): no real hub is reachable, so this one store,
 ' seeded from seed.xml, is what every stand-in answer is computed from and what every write changes.
 ' Program.vb routes SOAP posts to host pdf.reports.example to ReportService.vb as
 '   New ReportService(st As Store).Answer(op As String, a As String()) As Object
 ' (a = the request element's children's texts by position; Nothing = unknown method, sent as a SOAP Fault),
-' and everything else to Hub.vb. PDFs go into st.Files("/Cmy/<cmy>/<file>") (or a file under st.FileRoot).
+' and everything else to Hub.vb. PDFs go into st.Files("/Cmy/<cmy>/<file>").
 Option Strict Off
 Option Explicit On
 Option Infer On
@@ -28,23 +28,20 @@ Public Class Store
     ''' <summary>The day the seed was written for; Load moves every stored date by (today - baseDate).</summary>
     Public baseDate As String
     <XmlElement("community")> Public Communities As New List(Of EV.Community)
+    ''' <summary>The POST server's own password of each community (wsPOST.asmx).</summary>
+    <XmlElement("post")> Public PostLogins As New List(Of PostRow)
     <XmlElement("account")> Public Accounts As New List(Of AccountRow)
     <XmlElement("teller")> Public Tellers As New List(Of TellerRow)
     <XmlElement("track")> Public Tracks As New List(Of EV.tracksinfo)
     <XmlElement("result")> Public Results As New List(Of ResultRow)
     <XmlElement("ticket")> Public Tickets As New List(Of EV.transactioninfo)
-    <XmlElement("jackpot")> Public Jackpots As New List(Of JackpotRow)
-    <XmlElement("message")> Public Messages As New List(Of LogRow)
-    <XmlElement("flag")> Public Flags As New List(Of LogRow)
-    <XmlElement("command")> Public Commands As New List(Of LogRow)
     <XmlElement("transfer")> Public Transfers As New List(Of TransferRow)
 
     ''' <summary>
     ''' Files served by GET, keyed by URL path (for example "/Cmy/DEMO/x.pdf", any host). The report
-    ''' half puts its PDFs here; Program also serves them from the folder FileRoot if set.
+    ''' half puts its PDFs here.
     ''' </summary>
     <XmlIgnore> Public Files As New Dictionary(Of String, Byte())(StringComparer.OrdinalIgnoreCase)
-    <XmlIgnore> Public FileRoot As String
 
     Public Shared ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
 
@@ -94,15 +91,6 @@ Public Class Store
         Return s
     End Function
 
-    Public Sub Save(ByVal path As String)
-        Using f = File.Create(path)
-            Dim xn As New XmlSerializerNamespaces()
-            xn.Add("", Store.NS)
-            Dim ser As New XmlSerializer(GetType(Store))
-            ser.Serialize(f, Me, xn)
-        End Using
-    End Sub
-
     Public Shared Function Today() As String
         Return Date.Today.ToString("yyyy-MM-dd", Inv)
     End Function
@@ -115,14 +103,13 @@ Public Class Store
         Return d.ToString("0.00", Inv)
     End Function
 
-    ''' <summary>Moves every stored date (tracks, results, tickets, jackpots) by n days.</summary>
+    ''' <summary>Moves every stored date (tracks, results, tickets) by n days.</summary>
     Public Sub RollDates(ByVal n As Integer)
         If n = 0 Then Return
         Dim r = Function(d As String) If(String.IsNullOrEmpty(d), d, Date.Parse(d, Inv).AddDays(n).ToString("yyyy-MM-dd", Inv))
         For Each t In Tracks : t.dat = r(t.dat) : Next
         For Each x In Results : x.dat = r(x.dat) : Next
         For Each x In Tickets : x.dat = r(x.dat) : x.cdt = r(x.cdt) : Next
-        For Each x In Jackpots : x.dat = r(x.dat) : Next
     End Sub
 
     ' ---- communities, organizations, groups, venues ----
@@ -234,12 +221,6 @@ Public Class Store
     Public Function FindTicket(ByVal ser As String) As EV.transactioninfo
         Return Tickets.Find(Function(t) t.ser = ser)
     End Function
-
-    ' ---- logs ----
-
-    Public Sub LogCommand(ByVal cmy As String, ByVal cmd As String, ByVal arg As String)
-        Commands.Add(New LogRow With {.dtm = Now(), .cmy = cmy, .nam = cmd, .txt = arg})
-    End Sub
 End Class
 
 ''' <summary>One venue with the community, organization and group that hold it.</summary>
@@ -248,6 +229,12 @@ Public Class VenueRef
     Public org As EV.orginfo
     Public grp As EV.grpinfo
     Public ven As EV.veninfo
+End Class
+
+<XmlType([Namespace]:=Store.NS)>
+Public Class PostRow
+    <XmlAttribute> Public cmy As String
+    <XmlAttribute> Public pwd As String
 End Class
 
 ''' <summary>Balances and pin maps of one lid (a venue's terminal or an organization's bank, orginfo.bnk).</summary>
@@ -286,31 +273,6 @@ Public Class ResultRow
     ''' <summary>Set by notifyRaceOfficial.</summary>
     <XmlAttribute> Public official As Boolean
     <XmlElement("res")> Public res As New List(Of EV.raceresultinfo)
-End Class
-
-''' <summary>One row of the DataSet table "jackpot" (getJackpot/putJackpot), columns in this order.</summary>
-<XmlType([Namespace]:=Store.NS)>
-Public Class JackpotRow
-    <XmlAttribute> Public id As Integer
-    <XmlAttribute> Public pol As String
-    <XmlAttribute> Public nam As String
-    <XmlAttribute> Public leg As Integer
-    <XmlAttribute> Public tid As String
-    <XmlAttribute> Public rac As Integer
-    <XmlAttribute> Public amt As Double
-    <XmlAttribute> Public dat As String
-End Class
-
-''' <summary>A line of a log: a message sent, a terminal flag set, a command given (nam = method).</summary>
-<XmlType([Namespace]:=Store.NS)>
-Public Class LogRow
-    <XmlAttribute> Public dtm As String
-    <XmlAttribute> Public cmy As String
-    <XmlAttribute> Public org As String
-    <XmlAttribute> Public grp As String
-    <XmlAttribute> Public lid As Long
-    <XmlAttribute> Public nam As String
-    <XmlAttribute> Public txt As String
 End Class
 
 <XmlType([Namespace]:=Store.NS)>

@@ -1,5 +1,6 @@
 ' Stands in for Softgroup.NetResize (NetResize component, License, Resizer), which is not served.
-' It does not scale controls: the form keeps its own anchors and docking; MinimumSize is applied to the parent form.
+' When the parent control's client size changes from the size it was designed at (read at EndInit), it moves and
+' sizes every control inside it in the same proportion (fonts stay as they are); MinimumSize is applied to the parent.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -10,9 +11,8 @@ Public Class NetResize
 
     Private parentX As Control
     Private minimumSizeX As Size
-
-    Public Sub New()
-    End Sub
+    Private designSize As Size
+    Private ReadOnly designBounds As New List(Of KeyValuePair(Of Control, Rectangle))
 
     Public Sub New(ByVal container As IContainer)
         If container IsNot Nothing Then container.Add(Me)
@@ -45,6 +45,29 @@ Public Class NetResize
 
     Public Sub EndInit() Implements ISupportInitialize.EndInit
         ApplyMinimumSize()
+        If parentX Is Nothing Then Return
+        designSize = parentX.ClientSize
+        Record(parentX)
+        AddHandler parentX.ClientSizeChanged, AddressOf ScaleControls
+    End Sub
+
+    ''' <summary>Keeps the design bounds of every control inside c, parents before their children.</summary>
+    Private Sub Record(ByVal c As Control)
+        For Each ch As Control In c.Controls
+            designBounds.Add(New KeyValuePair(Of Control, Rectangle)(ch, ch.Bounds))
+            Record(ch)
+        Next
+    End Sub
+
+    Private Sub ScaleControls(ByVal sender As Object, ByVal e As EventArgs)
+        Dim cs As Size = parentX.ClientSize
+        If cs.Width = 0 Or cs.Height = 0 Or designSize.Width = 0 Or designSize.Height = 0 Then Return
+        Dim fx As Double = cs.Width / designSize.Width
+        Dim fy As Double = cs.Height / designSize.Height
+        For Each p In designBounds
+            Dim r As Rectangle = p.Value
+            p.Key.Bounds = New Rectangle(CInt(r.X * fx), CInt(r.Y * fy), CInt(r.Width * fx), CInt(r.Height * fy))
+        Next
     End Sub
 
     Private Sub ApplyMinimumSize()

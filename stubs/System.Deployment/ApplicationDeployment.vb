@@ -15,7 +15,7 @@ Namespace Global.System.Deployment.Application
 
         Public Shared ReadOnly Property CurrentDeployment As ApplicationDeployment
             Get
-                Throw New InvalidDeploymentException("Application is not network deployed.")
+                Throw New InvalidOperationException("Application is not network deployed.")
             End Get
         End Property
 
@@ -25,14 +25,6 @@ Namespace Global.System.Deployment.Application
             End Get
         End Property
 
-    End Class
-
-    Public Class InvalidDeploymentException
-        Inherits SystemException
-
-        Public Sub New(message As String)
-            MyBase.New(message)
-        End Sub
     End Class
 
 End Namespace

@@ -35,6 +35,29 @@ Public Class DialogTests
         Assert.Equal("NEWGRP", qes.textOut)
     End Sub
 
+    <Fact> Public Sub SaveDetailsFillsTheSavedPasswordOrAfcUserBackIn()
+        Dim pw = "", user = ""
+        For Each a In {Login("DEMO", "demo"), Login("AFC", "Mgr123", "MANAGER")}
+            qes = New Question
+            Answer(Sub(f)
+                       qes.chkSaveDetails.Checked = True
+                       a(f)
+                   End Sub)
+            qes.message(0, "DraviNia, LOGIN", "ENTER   COMMUNITY NAME")
+        Next
+        qes = New Question
+        Answer(Sub(f)
+                   qes.txtCmy.Text = "DE"
+                   pw = qes.txtPassword.Text
+                   qes.txtCmy.Text = ""
+                   qes.txtCmy.Text = "AF"
+                   user = qes.txtUser.Text
+                   Ok(f)
+               End Sub)
+        qes.message(0, "DraviNia, LOGIN", "ENTER   COMMUNITY NAME")
+        Assert.Equal({"demo", "MANAGER"}, {pw, user})
+    End Sub
+
     <Fact> Public Sub LoginDialogShowsUserBoxOnlyForAFCommunities()
         qes = New Question
         Dim afc, demo As Boolean

@@ -81,6 +81,7 @@ Public Class FormTests
         Assert.Equal("PLEASE SELECT A GROUP FIRST", f.labError.Text)
         Pick(f.lstOrg, "EVVORG")
         Pick(f.lstGrp, "SOUTH")
+        Pick(f.lstVen, "South Inn")
         Dim flg = (wsd.GetTerminals("EVVORG", "SOUTH").trm(0).flg + 1) Mod 10
         Dim noRow = "", result = "", shown = ""
         OnModal(Of ResetTerminals)(f.btnResetTerminals, Sub(r)
@@ -96,6 +97,8 @@ Public Class FormTests
         Assert.Equal("success", result)
         Assert.Equal(flg.ToString, shown)
         Assert.Equal(flg, wsd.GetTerminals("EVVORG", "SOUTH").trm(0).flg)
+        ' the main window's venue box shows the new flag, so UPDATE VENUE keeps it
+        Assert.Equal(flg.ToString, f.b13.Text)
     End Sub
 
     <Fact> Public Sub ExchangeRatesSavedComeBackFromTheHubAndInTheMainWindow()
@@ -118,11 +121,15 @@ Public Class FormTests
             Assert.Equal({"T4C", "T4S", "1.5", "2.5", "3.25"}, {o.exc, o.ext, o.exz.ToString, o.exy.ToString, o.exr.ToString})
             Assert.Equal("T4C", f.labCurrency.Text)
             Assert.Equal(3.25F, exr)
+            ' The form keeps saving to the organization it shows when the main window moves on.
+            Pick(f.lstOrg, "SOUTH")
         Finally
             x.txtExc.Text = was.exc : x.txtExt.Text = was.ext : x.txtExz.Text = was.exz.ToString : x.txtExy.Text = was.exy.ToString : x.txtExr.Text = was.exr.ToString
             x.btnSave.PerformClick()
             x.Close()
         End Try
+        Dim c = wsd.GetCommunity("DEMO")
+        Assert.Equal({was.exc, "NOK"}, c.org.Select(Function(o) o.exc))
     End Sub
 
     <Fact> Public Sub TaxRatesSavedComeBackFromTheHubAndInTheMainWindow()
@@ -145,11 +152,14 @@ Public Class FormTests
             Dim g = wsd.GetCommunity("DEMO").org(odx).grp(gdx)
             Assert.Equal({0.35F, 0.15F}, {g.exx, g.sxx})
             Assert.Equal(0.35F, exx)
+            Pick(f.lstGrp, "CITY")
         Finally
             x.txtExx.Text = was.exx.ToString : x.txtSxx.Text = was.sxx.ToString
             x.btnSave.PerformClick()
             x.Close()
         End Try
+        Dim n = wsd.GetCommunity("DEMO").org(0).grp
+        Assert.Equal({was.exx, was.sxx, 0.25F, 0.1F}, {n(1).exx, n(1).sxx, n(0).exx, n(0).sxx})
     End Sub
 
     <Fact> Public Sub ExportReportWritesTheSelectedTicketsToAnExcelFileInThePdfFolder()

@@ -15,6 +15,13 @@ Public Class LoginTests
         Assert.Equal("DEMO", CmyName)
     End Sub
 
+    <Fact> Public Sub CancelAfterAWrongPasswordLeavesTheLogin()
+        Using f As New DraviNiaMain
+            Assert.Equal(2, Answering(AddressOf f.Show, Login("DEMO", "wrong"), AddressOf Cancel, Login("DEMO", "demo")))
+            Assert.True(f.IsDisposed)
+        End Using
+    End Sub
+
     <Fact> Public Sub AfcUserLoginRefusesWrongPasswordAndLevel2UserThenAsksAgain()
         Dim n = Seen.Count
         Answer(Login("AFC", "wrong", "MANAGER"), AddressOf Ok, Login("AFC", "Clerk22", "CLERK"), AddressOf Ok)
@@ -33,7 +40,13 @@ Public Class LoginTests
         Assert.Equal({"AFCORG"}, f.lstOrg.Items.Cast(Of Object).Select(Function(o) o.ToString))
     End Sub
 
-    <Fact> Public Sub AusWithPokerLogsInInPostMode()
+    <Fact> Public Sub PostPasswordsLogInInPostModeAndAWrongOneAsksAgain()
+        Dim n = Seen.Count
+        Answer(Login("EVVETIX", "POKER"))
+        Main("EVVETIX", "POST")
+        Assert.Equal(2, Seen.Count - n)
+        Assert.Equal("POST", cmy)
+        Assert.Equal("EVVETIX", CmyName)
         Dim f = Main("AUS", "POKER")
         Assert.Equal("POST", cmy)
         Assert.Equal("AUS", CmyName)

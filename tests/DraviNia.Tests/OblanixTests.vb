@@ -67,7 +67,7 @@ Public Class OblanixTests
         End Try
     End Sub
 
-    <Fact> Public Sub SummaryShowsTheOblanixDateSummaryInAPrintPreview()
+    <Fact> Public Sub SummaryPreviewsTheOblanixDateSummaryOfTheDatesPicked()
         Using o = Open()
             Dim seen As String = ""
             Answer(Dates(Date.Today, Date.Today), Sub(f)
@@ -76,6 +76,9 @@ Public Class OblanixTests
                                                   End Sub)
             o.btnOblanixDateSummary.PerformClick()
             Assert.Equal("PrintPreviewDialog", seen)
+            Dim pnt = o.GetType().GetField("pnt", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+            Dim cs As EVVETIX.DateSummary = pnt.GetType().GetField("cs", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pnt)
+            Assert.Equal({Date.Today.ToString("yyyy-MM-dd") & " 40"}, cs.trx.Select(Function(r) r.dat & " " & r.amt))
         End Using
     End Sub
 End Class

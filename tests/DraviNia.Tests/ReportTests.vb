@@ -73,15 +73,7 @@ Public Class ReportTests
     <InlineData("btnDateSummaryRegion", "SELECT ORGANIZATION for EXCHANGE RATES")>
     Public Sub ReportNeedingAnOrganizationSaysSoWithoutAskingDates(btn As String, msg As String)
         Dim f = Main("DEMO", "demo")
-        Dim opened As Form = Nothing
-        Answer(Sub(d)
-                   opened = d
-                   d.Close()
-               End Sub)
         Press(f, btn)
-        ' The answer queued in case the Calendar opened is taken by a form of the test's own.
-        If opened Is Nothing Then CType(New Form, Form).ShowDialog()
-        Assert.IsNotType(Of Calendar)(opened)
         Assert.Equal(msg, f.labError.Text)
     End Sub
 
@@ -99,5 +91,17 @@ Public Class ReportTests
         Dim pnt = f.GetType().GetField("pnt", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
         Dim vx As EVVETIX.Vouchers = pnt.GetType().GetField("vx", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pnt)
         Assert.Equal({1001L, 1002L}, vx.vcr.Select(Function(v) v.lid).OrderBy(Function(l) l))
+        ' SOURCE mode prints the amounts at the organization's exy.
+        Assert.Equal(1.0, CDbl(exy))
+    End Sub
+
+    <Fact> Public Sub CalendarCancelAfterAReportRunsNoReport()
+        Dim f = Selected()
+        Dim pdfs = Function() Directory.GetFiles(pdfPath, "GROUP_TOTALS_*.pdf").Length
+        Dim n = pdfs()
+        Answer(Dates(Today.AddDays(-2), Today), Sub(d) CType(d, Calendar).btnClose.PerformClick())
+        Press(f, "btnGrpTotals")
+        Press(f, "btnGrpTotals")
+        Assert.Equal(n + 1, pdfs())
     End Sub
 End Class

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' EDIT TICKETS jobs of the main window against the hub stand-in, community DEMO (seed tickets
-''' 1002003xx). Writes: UPDATE 304 and 305 (COAST), CANCEL BET 302, FINALIZE 303; 301, 307 and 308
-''' are only read.
+''' 1002003xx). Writes: UPDATE 304 and 305, CANCEL BET 309 and 310 (COAST), FINALIZE 303; 301, 302,
+''' 307 and 308 are only read.
 ''' </summary>
 Public Class TicketTests
     ''' <summary>Selects NORTH and a group, dates from five days back to today, and SELECT TRANSACTIONS.</summary>
@@ -106,13 +106,12 @@ Public Class TicketTests
         Assert.Equal("CANCEL/0/0/0/3", t.sts & "/" & t.amt & "/" & t.pay & "/" & t.rfd & "/" & t.flg)
     End Sub
 
-    <Fact> Public Sub CancelBetCancelsTheTicketAtTheTote()
-        Dim f = Open("CITY")
-        Pick(f.lstTransactions, "100200302")
-        Answer(AddressOf Ok)
-        f.btnCancelBet.PerformClick()
-        Dim t = Hub("100200302")
-        Assert.Equal("Cancel/4", t.sts & "/" & t.rfd)
+    <Fact> Public Sub CancelBetCancelsEachSelectedTicketAtTheTote()
+        Dim f = Open("COAST")
+        f.lstTransactions.SelectedItems.Add("100200309")
+        f.lstTransactions.SelectedItems.Add("100200310")
+        Assert.Equal(2, Answering(AddressOf f.btnCancelBet.PerformClick, AddressOf Ok))
+        Assert.Equal("Cancel/3 Cancel/6", Hub("100200309").sts & "/" & Hub("100200309").rfd & " " & Hub("100200310").sts & "/" & Hub("100200310").rfd)
     End Sub
 
     <Fact> Public Sub FinalizeNeedsASelectionThenSettlesTheTicket()

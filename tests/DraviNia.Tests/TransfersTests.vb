@@ -35,8 +35,10 @@ Public Class TransfersTests
 
     <Fact> Public Sub TransferMovesTheAmountBetweenLocalAndBetweenUsAccounts()
         Dim f = Main("EVVETIX", "evx")
-        Dim s0, d0, s1, d1, sUS0, dUS0, sUS1, dUS1 As Double, done = "", doneUS = ""
+        Dim s0, d0, s1, d1, sUS0, dUS0, sUS1, dUS1 As Double, done = "", doneUS = "", inside = False
         OnModal(Of accountTransfers)(f.btnCredit, Sub(t)
+                                                      ' the form is sized to the screen, and its controls scaled into it
+                                                      inside = t.ClientRectangle.Contains(t.btnTransfer.Bounds) And t.ClientRectangle.Contains(t.btnPrintTransfers.Bounds)
                                                       Balances(t, "EVVORG", "WEST")
                                                       s0 = Money(Row(t, "3001").SubItems(6).Text) : d0 = Money(Row(t, "3002").SubItems(6).Text)
                                                       sUS0 = Money(Row(t, "3001").SubItems(9).Text) : dUS0 = Money(Row(t, "3002").SubItems(9).Text)
@@ -47,6 +49,7 @@ Public Class TransfersTests
                                                       doneUS = t.labComplete.Text
                                                       sUS1 = Money(Row(t, "3001").SubItems(9).Text) : dUS1 = Money(Row(t, "3002").SubItems(9).Text)
                                                   End Sub)
+        Assert.True(inside)
         Assert.Equal({"COMPLETED", "COMPLETED"}, {done, doneUS})
         Assert.Equal({s0 - 10, d0 + 10, sUS0 - 5, dUS0 + 5}, {s1, d1, sUS1, dUS1})
         Assert.Equal({s1, d1}, {Money(wsd.GetBalance(3001).bal), Money(wsd.GetBalance(3002).bal)})
