@@ -54,22 +54,6 @@ Public Module Dialogs
                End Sub
     End Function
 
-    ''' <summary>Runs act and answers each Question dialog it opens with the next of a, the last one over again; gives how many opened.</summary>
-    Public Function Answering(act As Action, ParamArray a() As Action(Of Form)) As Integer
-        Dim n = 0
-        Using tm As New Timer With {.Interval = 50}
-            AddHandler tm.Tick, Sub()
-                                    If qes.Visible AndAlso qes.Modal Then
-                                        n += 1
-                                        a(Math.Min(n, a.Length) - 1)(qes)
-                                    End If
-                                End Sub
-            tm.Start()
-            act()
-        End Using
-        Return n
-    End Function
-
     ''' <summary>A click on one day of a MonthCalendar.</summary>
     Public Sub Click(mc As MonthCalendar, d As Date)
         mc.SetDate(d)

@@ -1,8 +1,8 @@
 Imports OfficeOpenXml
 
 ''' <summary>
-''' Drives a modal form that a click opens, and a dialog that opens inside it, each from a timer
-''' that lives only for that click (the shared answer timer does not tick while one of its
+''' Drives a modal form that a click opens, and the dialogs that an action opens, each from a timer
+''' that lives only for that click or action (the shared answer timer does not tick while one of its
 ''' answers runs, and nothing is left behind to answer a later dialog).
 ''' </summary>
 Public Module ModalForms
@@ -31,19 +31,21 @@ Public Module ModalForms
         Assert.True(ran, "no modal form opened")
     End Sub
 
-    ''' <summary>Clicks button and answers the dialog d (qes, cal) it opens with a.</summary>
-    Public Sub OnNested(d As Form, a As Action(Of Form), button As Button)
+    ''' <summary>Runs act and answers each dialog of type T it opens with the next of a, the last one over again; gives how many opened.</summary>
+    Public Function Answering(Of T As Form)(act As Action, ParamArray a() As Action(Of Form)) As Integer
+        Dim n = 0
         Using tm As New Timer With {.Interval = 50}
             AddHandler tm.Tick, Sub()
-                                    If d.Visible AndAlso d.Modal Then
-                                        tm.Stop()
-                                        a(d)
-                                    End If
+                                    Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                    If d Is Nothing Then Return
+                                    n += 1
+                                    a(Math.Min(n, a.Length) - 1)(d)
                                 End Sub
             tm.Start()
-            button.PerformClick()
+            act()
         End Using
-    End Sub
+        Return n
+    End Function
 End Module
 
 Public Class FormTests

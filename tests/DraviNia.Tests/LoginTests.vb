@@ -17,7 +17,7 @@ Public Class LoginTests
 
     <Fact> Public Sub CancelAfterAWrongPasswordLeavesTheLogin()
         Using f As New DraviNiaMain
-            Assert.Equal(2, Answering(AddressOf f.Show, Login("DEMO", "wrong"), AddressOf Cancel, Login("DEMO", "demo")))
+            Assert.Equal(2, Answering(Of Question)(AddressOf f.Show, Login("DEMO", "wrong"), AddressOf Cancel, Login("DEMO", "demo")))
             Assert.True(f.IsDisposed)
         End Using
     End Sub

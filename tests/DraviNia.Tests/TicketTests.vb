@@ -110,7 +110,7 @@ Public Class TicketTests
         Dim f = Open("COAST")
         f.lstTransactions.SelectedItems.Add("100200309")
         f.lstTransactions.SelectedItems.Add("100200310")
-        Assert.Equal(2, Answering(AddressOf f.btnCancelBet.PerformClick, AddressOf Ok))
+        Assert.Equal(2, Answering(Of Question)(AddressOf f.btnCancelBet.PerformClick, AddressOf Ok))
         Assert.Equal("Cancel/3 Cancel/6", Hub("100200309").sts & "/" & Hub("100200309").rfd & " " & Hub("100200310").sts & "/" & Hub("100200310").rfd)
     End Sub
 

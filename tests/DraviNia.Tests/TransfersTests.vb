@@ -24,7 +24,7 @@ Public Class TransfersTests
         ClickCell(t, dst, col)
         ClickCell(t, src, col)
         t.txtCashTransfer.Text = amt
-        OnNested(qes, AddressOf Ok, t.btnTransfer)
+        Answering(Of Question)(AddressOf t.btnTransfer.PerformClick, AddressOf Ok)
     End Sub
 
     Private Shared Sub Balances(t As accountTransfers, org As String, Optional grp As String = Nothing)
@@ -76,7 +76,7 @@ Public Class TransfersTests
         wsd.transferFunds(3001, -1, "", 3002, 1, "", "T4 REPORT")
         OnModal(Of accountTransfers)(f.btnCredit, Sub(t)
                                                       Pick(t.lstOrg, "EVVORG")
-                                                      OnNested(cal, Dates(Today.AddDays(-7), Today), t.btnPrintTransfers)
+                                                      Answering(Of Calendar)(AddressOf t.btnPrintTransfers.PerformClick, Dates(Today.AddDays(-7), Today))
                                                       msg = t.labError.Text
                                                   End Sub)
         Assert.Equal("SUCCESS", msg)
