@@ -36,16 +36,18 @@ Public Class exchangeRatesForm
                 labError.Text = rts
                 Exit Sub
             End If
-            ' The main window reads the rates from cy and from the globals that selecting an
-            ' organization sets.
+            ' The main window reads the rates from cy and, where it has an organization selected,
+            ' from the globals that selecting it set.
             cy = wsd.GetCommunity(CmyName)
-            exc = cy.org(odx).exc
-            exz = cy.org(odx).exz
-            exr = cy.org(odx).exr
-            exy = cy.org(odx).exy
-            For Each f As DraviNiaMain In Application.OpenForms.OfType(Of DraviNiaMain)()
-                f.labCurrency.Text = exc
-            Next
+            If odx > -1 Then
+                exc = cy.org(odx).exc
+                exz = cy.org(odx).exz
+                exr = cy.org(odx).exr
+                exy = cy.org(odx).exy
+                For Each f As DraviNiaMain In Application.OpenForms.OfType(Of DraviNiaMain)()
+                    f.labCurrency.Text = exc
+                Next
+            End If
             labError.Text = "RATES SAVED"
         Catch ex As Exception
             labError.Text = ex.Message

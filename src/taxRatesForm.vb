@@ -32,7 +32,7 @@ Public Class taxRatesForm
             End If
             ' exx is the global that selecting a group sets from cy.
             cy = wsd.GetCommunity(CmyName)
-            exx = cy.org(odx).grp(gdx).exx
+            If odx > -1 AndAlso gdx > -1 Then exx = cy.org(odx).grp(gdx).exx
             labError.Text = "TAX RATES SAVED"
         Catch ex As Exception
             labError.Text = ex.Message

@@ -9,6 +9,7 @@ bash stubs/printer.sh || echo "no PDF printer; only the print previews need it" 
 bash stubs/hub.sh start || exit 1
 trap 'bash stubs/hub.sh stop' EXIT
 export http_proxy=http://127.0.0.1:8091 MONO_IOMAP=all PATH="$PWD/stubs/viewer:$PATH"
+export FONTCONFIG_FILE="$PWD/stubs/fonts.conf"
 if [ -n "$DISPLAY" ]; then
   mono src/bin/Debug/net48/DraviNia.exe
 else

@@ -95,10 +95,10 @@ Public Class ReportService
         Return String.IsNullOrEmpty(want) OrElse String.Equals(v, want, StringComparison.OrdinalIgnoreCase)
     End Function
 
-    ''' <summary>The rate of the report mode for a ticket's organization: 0 source (1), 1 local (exz), 2 US$ (exr).</summary>
+    ''' <summary>The rate of the report mode for a ticket's organization: 0 source (exy), 1 local (exz), 2 US$ (exr).</summary>
     Function Rate(ByVal t As EV.transactioninfo) As Double
         Dim o = st.FindOrg(c, t.org)
-        Dim r As Double = If(o Is Nothing, 1, If(mode = 1, o.exz, If(mode = 2, o.exr, 1)))
+        Dim r As Double = If(o Is Nothing, 1, If(mode = 1, o.exz, If(mode = 2, o.exr, o.exy)))
         Return If(r = 0, 1, r)
     End Function
 

@@ -123,8 +123,12 @@ Public Class FormTests
             Assert.Equal({"T4C", "T4S", "1.5", "2.5", "3.25"}, {o.exc, o.ext, o.exz.ToString, o.exy.ToString, o.exr.ToString})
             Assert.Equal("T4C", f.labCurrency.Text)
             Assert.Equal(3.25F, exr)
-            ' The form keeps saving to the organization it shows when the main window moves on.
+            ' The form keeps saving to the organization it shows when the main window moves on,
+            ' or has none selected.
             Pick(f.lstOrg, "SOUTH")
+            Raise(f.btnCmy, "Click")
+            x.btnSave.PerformClick()
+            Assert.Equal("RATES SAVED", x.labError.Text)
         Finally
             x.txtExc.Text = was.exc : x.txtExt.Text = was.ext : x.txtExz.Text = was.exz.ToString : x.txtExy.Text = was.exy.ToString : x.txtExr.Text = was.exr.ToString
             x.btnSave.PerformClick()
@@ -155,6 +159,10 @@ Public Class FormTests
             Assert.Equal({0.35F, 0.15F}, {g.exx, g.sxx})
             Assert.Equal(0.35F, exx)
             Pick(f.lstGrp, "CITY")
+            ' SOUTH has no group, so the main window has none selected.
+            Pick(f.lstOrg, "SOUTH")
+            x.btnSave.PerformClick()
+            Assert.Equal("TAX RATES SAVED", x.labError.Text)
         Finally
             x.txtExx.Text = was.exx.ToString : x.txtSxx.Text = was.sxx.ToString
             x.btnSave.PerformClick()
