@@ -67,11 +67,7 @@ Partial Public Class DraviNiaMain
             ' The lists are already cleared, so an empty organization leaves everything blank.
             If org = "" Then Return
             odx = GetOdx(org)
-            exc = cy.org(odx).exc
-            exz = cy.org(odx).exz
-            exr = cy.org(odx).exr
-            exy = cy.org(odx).exy
-            labCurrency.Text = exc
+            SetOrgRates()
             ' The current mode is applied again to refresh the report button for the new
             ' organization.
             SetReportMode(ReportMode)
@@ -80,6 +76,14 @@ Partial Public Class DraviNiaMain
         Catch ex As Exception
             displayErrorMessage(ex.Message)
         End Try
+    End Sub
+    ''' <summary>The rate globals and the currency label from the selected organization (odx); EXCHANGE RATES calls it after a save.</summary>
+    Friend Sub SetOrgRates()
+        exc = cy.org(odx).exc
+        exz = cy.org(odx).exz
+        exr = cy.org(odx).exr
+        exy = cy.org(odx).exy
+        labCurrency.Text = exc
     End Sub
     Private Sub SelectGroup()
         Try

@@ -40,12 +40,8 @@ Public Class exchangeRatesForm
             ' from the globals that selecting it set.
             cy = wsd.GetCommunity(CmyName)
             If odx > -1 Then
-                exc = cy.org(odx).exc
-                exz = cy.org(odx).exz
-                exr = cy.org(odx).exr
-                exy = cy.org(odx).exy
                 For Each f As DraviNiaMain In Application.OpenForms.OfType(Of DraviNiaMain)()
-                    f.labCurrency.Text = exc
+                    f.SetOrgRates()
                 Next
             End If
             labError.Text = "RATES SAVED"
