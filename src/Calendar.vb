@@ -33,6 +33,10 @@ Public Class Calendar
             labError.Text = "SELECT END DATE"
             Exit Sub
         End If
+        If String.CompareOrdinal(sDate, eDate) > 0 Then
+            labError.Text = "START DATE IS AFTER END DATE"
+            Exit Sub
+        End If
         ' Under ShowDialog this closes the form and returns OK.
         DialogResult = Windows.Forms.DialogResult.OK
     End Sub
