@@ -140,7 +140,7 @@ Partial Public Class DraviNiaMain
                 e = "SN:- " & e
             End If
 
-            grpResults.Text = "RESULTS     " & rs.res(1).trk.ToUpper & "   Race   " & rac.ToString & "     " & e
+            grpResults.Text = "RESULTS     " & If(rs.res Is Nothing, "", rs.res(1).trk.ToUpper) & "   Race   " & rac.ToString & "     " & e
 
 
             If rs.nre = 0 Then
@@ -313,7 +313,7 @@ Partial Public Class DraviNiaMain
         tk = wsd.GetTracks(lid)
 
         Try
-            For v = 0 To tk.nts - 1
+            For v = 0 To If(tk Is Nothing, -1, tk.nts - 1)
                 Dim lv As New ListViewItem
                 lv.Text = tk.trk(v).tid
                 lv.SubItems.Add(tk.trk(v).trk)
@@ -466,7 +466,7 @@ Partial Public Class DraviNiaMain
                             Next
                         End If
                         If odx > -1 Or gdx > -1 Then
-                            idleSec = cy.org(0).grp(0).idl
+                            idleSec = cy.org(odx).grp(0).idl
                             Exit Do
                         End If
                         Exit Do
@@ -613,7 +613,7 @@ Partial Public Class DraviNiaMain
                 sDt = dtpStart.Value.ToString("yyyy-MM-dd")
                 eDt = dtpEnd.Value.ToString("yyyy-MM-dd")
 
-                If tk.trk Is Nothing Then
+                If tk Is Nothing OrElse tk.trk Is Nothing Then
                     displayErrorMessage("NO TRACKS RECEIVED   " & cmy)
                 Else
 
@@ -632,6 +632,7 @@ Partial Public Class DraviNiaMain
 
         Catch ex As Exception
             wa = "COMMUNITY LOGIN FAILED.!||TRY AGAIN.?"
+            displayErrorMessage(wa)
 
         End Try
 
@@ -641,8 +642,8 @@ Partial Public Class DraviNiaMain
 
     Sub updateListVenues(ByVal lid As Int64, ByVal nam As String)
         For i As Integer = 0 To lstVen.Items.Count - 1
-            If lstVen.Items(i).Tag = lid Then
-                lstVen.Items(i).SubItems(1).Text = nam
+            If lstVen.Items(i).SubItems(1).Text = lid.ToString Then
+                lstVen.Items(i).Text = nam
             End If
         Next
 
