@@ -13,6 +13,7 @@ Partial Public Class DraviNiaMain
             exx = 1.0
             org = ""
             grp = ""
+            ven = ""
             ' The selection indices go back to -1 and lid to 0 so later guards such as odx < 0
             ' treat nothing as selected.
             odx = -1

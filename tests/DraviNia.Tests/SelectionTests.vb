@@ -99,7 +99,7 @@ Public Class SelectionTests
         Raise(f.btnCmy, "Click")
         Assert.Contains("NORTH", Texts(f.lstOrg))
         Assert.Equal({0, 0}, {f.lstGrp.Items.Count, f.lstVen.Items.Count})
-        Assert.Equal({"", "", ""}, {f.b1.Text, f.txtTid.Text, org})
+        Assert.Equal({"", "", "", ""}, {f.b1.Text, f.txtTid.Text, org, f.lstInfo.Items(3).SubItems(1).Text})
         Assert.True(f.lstTid.Items.Count > 0)
     End Sub
 
