@@ -11,6 +11,7 @@ Public Class Qax
     Private blnMoving As Boolean = False
     Private MouseDownX As Integer
     Private MouseDownY As Integer
+    Private DownLocation As Point
 
     Protected  Overrides ReadOnly Property CreateParams As CreateParams
         Get
@@ -100,6 +101,7 @@ Public Class Qax
     ''' is not disposed here.
     ''' </summary>
     Private Sub moveImage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles moveImage.Click
+        If Me.Location <> DownLocation Then Return
         RetValue = False
         Me.Hide()
     End Sub
@@ -136,7 +138,7 @@ Public Class Qax
             Case 4 : Me.Buttons1.Text = "YES" : Me.Buttons2.Text = "NO" : txtIn.Visible = True : txtOut.Visible = False : cal.Hide()
             Case 5
                 Me.Buttons1.Text = "OK" : Me.Buttons2.Text = "CANCEL" : txtIn.Visible = False : txtOut.Visible = False
-                cal = New rosCalendar
+                NewCalendar()
                 cal.Visible = True
                 cal.oneDate = True
                 ' Reads the message that Answer placed in txtIn, so Answer must set txtIn before
@@ -146,7 +148,7 @@ Public Class Qax
                 AddHandler cal.sDateChanged, AddressOf Me.OnsDateChanged
             Case 6
                 Me.Buttons1.Text = "OK" : Me.Buttons2.Text = "CANCEL" : txtIn.Visible = False : txtOut.Visible = False
-                cal = New rosCalendar
+                NewCalendar()
                 cal.Visible = True
                 cal.twoDates = True
                 cal.msg = txtIn.Text
@@ -156,6 +158,15 @@ Public Class Qax
             Case 7
                 Me.Buttons1.Text = "OK" : Me.Buttons2.Text = "CANCEL" : txtOut.PasswordChar = "*" : txtIn.Visible = True : txtOut.Visible = True : cal.Hide()
         End Select
+    End Sub
+
+    Private Sub NewCalendar()
+        RemoveHandler cal.sDateChanged, AddressOf Me.OnsDateChanged
+        RemoveHandler cal.eDateChanged, AddressOf Me.OneDateChanged
+        cal.Dispose()
+        cal = New rosCalendar
+        Controls.Add(cal)
+        cal.Location = New Point(5, 29)
     End Sub
 
     Private Sub OnsDateChanged(ByVal d As Date)
@@ -178,6 +189,7 @@ Public Class Qax
     Private Sub LblHeader_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblHeader.MouseDown, moveImage.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             blnMoving = True
+            DownLocation = Me.Location
             MouseDownX = e.X
             MouseDownY = e.Y
         End If
