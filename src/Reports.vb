@@ -99,6 +99,7 @@ Public Class PrintReport
             End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -114,7 +115,11 @@ Public Class PrintReport
             Dim fn As String = System.IO.Path.GetFileName(pp)
             ' The file is fetched from a per-cmy folder on the report host. Only its file name is
             ' taken from the service result.
-            downloadPDF("http://pdf.reports.example/Cmy/" & cmy & "/" & fn)
+            Try
+                downloadPDF("http://pdf.reports.example/Cmy/" & cmy & "/" & fn)
+            Catch
+                Return "PDF NOT CREATED"
+            End Try
             showPDF(fn)
             pp = "success"
         End If
@@ -1251,7 +1256,7 @@ Public Class PrintReport
         doc.DefaultPageSettings.Landscape = False
         MaxItem = sw.nts
         ItemCount = 50
-        MaxPage = Math.Ceiling(MaxItem / ItemCount)
+        MaxPage = 1
         Page = 0
         StartItem = ItemCount * -1
         showPreview(doc)
