@@ -211,8 +211,9 @@ Public Class accountTransfers
 
             lstVenues.Items.Add(lvi)
 
-            total = total + Double.Parse(wl.venue(n).bal)
-            totalUS = totalUS + Double.Parse(wl.venue(n).balUS)
+            Dim v As Double
+            If Double.TryParse(wl.venue(n).bal, v) Then total = total + v
+            If Double.TryParse(wl.venue(n).balUS, v) Then totalUS = totalUS + v
         Next
 
         lstVenues.EndUpdate()
