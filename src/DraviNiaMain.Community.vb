@@ -677,7 +677,7 @@ Partial Public Class DraviNiaMain
         Try
 
 
-            conx.ConnectionString = "Server=10.127.37.13;Port=3306;User=root;Password=<password>;Database=cmy" & c
+            conx.ConnectionString = My.Settings.cmyConnectionString & c
 
             conx.Open()
             cmd.Connection = conx
@@ -704,7 +704,7 @@ Partial Public Class DraviNiaMain
         Dim myAdapter As MySql.Data.MySqlClient.MySqlDataAdapter
         Dim myDataSet As New DataSet
 
-        conx.ConnectionString = "Server=10.127.37.13;Port=3306;User=root;Password=<password>;Database=cmy" & c
+        conx.ConnectionString = My.Settings.cmyConnectionString & c
 
         cmd.Connection = conx
         cmd.CommandType = CommandType.Text

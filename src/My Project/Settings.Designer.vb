@@ -124,6 +124,13 @@ Namespace My
                 Return CType(Me("cmysewConnectionString"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), Global.System.Configuration.DefaultSettingValueAttribute("Server=10.127.37.13;Port=3306;User=root;Password=<password>;Database=cmy")> _
+        Public ReadOnly Property cmyConnectionString() As String
+            Get
+                Return CType(Me("cmyConnectionString"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
