@@ -423,13 +423,13 @@ Partial Public Class DraviNiaMain
         b(ndx).BackColor = Color.DarkSlateGray
         b(ndx).ForeColor = Color.White
     End Sub
-    Private Sub b1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles b1.KeyPress, b2.KeyPress, b3.KeyPress, b4.KeyPress, b5.KeyPress, b6.KeyPress, b7.KeyPress, b8.KeyPress, b9.KeyPress, b10.KeyPress, b11.KeyPress, b12.KeyPress, b13.KeyPress
+    Private Sub b1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles b1.KeyDown, b2.KeyDown, b3.KeyDown, b4.KeyDown, b5.KeyDown, b6.KeyDown, b7.KeyDown, b8.KeyDown, b9.KeyDown, b10.KeyDown, b11.KeyDown, b12.KeyDown, b13.KeyDown
         Dim ndx As Integer = CType(sender, Control).Tag
-        Select Case (e.KeyChar)
+        Select Case (e.KeyCode)
             ' Enter tidies the field and moves to the next box, wrapping from 13 back to 1. Boxes
             ' 2 and 3 are capitalized by Capinit. Boxes 6, 7 and 13 become "0" when empty, because
             ' btnSave_Click parses them as numbers.
-            Case Chr(13)
+            Case Keys.Enter
                 Dim rf As String = b(ndx).Text
                 Select Case (ndx)
                     Case 1
@@ -463,16 +463,15 @@ Partial Public Class DraviNiaMain
                 Else
                     b(1).Focus()
                 End If
-            ' These characters step focus forward or back through the 13 boxes, wrapping at each
-            ' end. e.Handled is not set, so the character is still typed into the box.
-            Case Chr(39), Chr(40)
+            ' The arrow keys step focus forward or back through the 13 boxes, wrapping at each end.
+            Case Keys.Right, Keys.Down
                 ndx += 1
                 If ndx > 13 Then
                     b(1).Focus()
                 Else
                     b(ndx).Focus()
                 End If
-            Case Chr(37), Chr(38)
+            Case Keys.Left, Keys.Up
                 ndx -= 1
                 If ndx > 0 Then
                     b(ndx).Focus()

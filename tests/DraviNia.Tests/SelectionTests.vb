@@ -121,8 +121,15 @@ Public Class SelectionTests
         f.b2.Text = "north side" : f.b3.Text = "old TOWN"
         f.b4.Text = "" : f.b6.Text = "" : f.b7.Text = "" : f.b13.Text = ""
         For Each x In {f.b2, f.b3, f.b4, f.b6, f.b7, f.b13}
-            Raise(x, "KeyPress", New KeyPressEventArgs(Chr(13)))
+            Raise(x, "KeyDown", New KeyEventArgs(Keys.Enter))
         Next
         Assert.Equal({"North Side", "Old Town", "", "0", "0", "0"}, {f.b2.Text, f.b3.Text, f.b4.Text, f.b6.Text, f.b7.Text, f.b13.Text})
+        f.b4.Focus()
+        Raise(f.b4, "KeyPress", New KeyPressEventArgs("'"c))
+        Assert.Same(f.b4, f.ActiveControl)
+        Raise(f.b4, "KeyDown", New KeyEventArgs(Keys.Down))
+        Assert.Same(f.b5, f.ActiveControl)
+        Raise(f.b5, "KeyDown", New KeyEventArgs(Keys.Left))
+        Assert.Same(f.b4, f.ActiveControl)
     End Sub
 End Class
