@@ -619,43 +619,47 @@ Partial Public Class DraviNiaMain
             labError.Text = Nothing
             mod1 = New EVVETIX.Venue
             srv = New post.Venue
-            If String.IsNullOrEmpty(b(1).Text) Then
-                mod1.lid = 0
-            Else
-                ' Blank numeric fields become 0. Text that is not a number makes Parse throw, and
-                ' no handler here catches it.
-                mod1.lid = Long.Parse(b(1).Text)
-            End If
-            mod1.org = b(2).Text.Trim
-            mod1.grp = b(3).Text.Trim
-            mod1.ven = b(4).Text.Trim
-            mod1.typ = b(5).Text.Trim
-            If String.IsNullOrEmpty(b(6).Text) Then
-                mod1.bal = 0
-            Else
-                mod1.bal = Double.Parse(b(6).Text)
-            End If
-            If String.IsNullOrEmpty(b(7).Text) Then
-                mod1.cid = 0
-            Else
-                ' The customer id is parsed as a Double first, so "12.7" is stored as 13.
-                mod1.cid = CLng(Double.Parse(b(7).Text))
-            End If
-            mod1.acc = b(8).Text.Trim
-            mod1.pin = b(9).Text.Trim
-            mod1.job = b(10).Text.Trim
-            mod1.tx1 = b(11).Text.Trim
-            mod1.tx2 = b(12).Text.Trim
-            If String.IsNullOrEmpty(b(13).Text) Then
-                mod1.flg = 0
-            Else
-                mod1.flg = Integer.Parse(b(13).Text)
-            End If
-            ' req is overwritten by each call. Only the result of the last call made is tested,
-            ' which is the US PIN map when both US fields are filled and AddPinMap otherwise.
+            Try
+                If String.IsNullOrEmpty(b(1).Text) Then
+                    mod1.lid = 0
+                Else
+                    ' Blank numeric fields become 0. Text that is not a number makes Parse throw; the
+                    ' catch below shows the message and nothing is saved.
+                    mod1.lid = Long.Parse(b(1).Text)
+                End If
+                mod1.org = b(2).Text.Trim
+                mod1.grp = b(3).Text.Trim
+                mod1.ven = b(4).Text.Trim
+                mod1.typ = b(5).Text.Trim
+                If String.IsNullOrEmpty(b(6).Text) Then
+                    mod1.bal = 0
+                Else
+                    mod1.bal = Double.Parse(b(6).Text)
+                End If
+                If String.IsNullOrEmpty(b(7).Text) Then
+                    mod1.cid = 0
+                Else
+                    ' The customer id is parsed as a Double first, so "12.7" is stored as 13.
+                    mod1.cid = CLng(Double.Parse(b(7).Text))
+                End If
+                mod1.acc = b(8).Text.Trim
+                mod1.pin = b(9).Text.Trim
+                mod1.job = b(10).Text.Trim
+                mod1.tx1 = b(11).Text.Trim
+                mod1.tx2 = b(12).Text.Trim
+                If String.IsNullOrEmpty(b(13).Text) Then
+                    mod1.flg = 0
+                Else
+                    mod1.flg = Integer.Parse(b(13).Text)
+                End If
+            Catch exp As Exception
+                displayErrorMessage(exp.Message)
+                Exit Sub
+            End Try
+            ' Each call runs only when the one before it succeeded, so req keeps the first failure.
             req = wsd.UpdateVenue(mod1)
-            req = wsd.AddPinMap(mod1.lid, mod1.acc, mod1.pin)
-            If Not String.IsNullOrEmpty(b8US.Text) Then
+            If req = "success" Then req = wsd.AddPinMap(mod1.lid, mod1.acc, mod1.pin)
+            If req = "success" AndAlso Not String.IsNullOrEmpty(b8US.Text) Then
                 If Not String.IsNullOrEmpty(b9US.Text) Then
                     req = wsd.UpdatePinMapUS(mod1.lid, b8US.Text, b9US.Text)
                 End If

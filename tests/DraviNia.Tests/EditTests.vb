@@ -92,6 +92,14 @@ Public Class EditTests
         Assert.Equal({"Renamed Venue|" & lid}, Names(f.lstVen))
         Assert.Equal("UV2/2468/UVUS2/1357", AccPin(lid))
         Assert.Equal("Renamed Venue", HubGroup(g).ven.Single().ven)
+        f.b3.Text = "NOGROUP"
+        f.btnSave.PerformClick()
+        Assert.Equal("ERROR GROUP NOT FOUND NORTH/NOGROUP", f.labError.Text)
+        Assert.Equal(Color.IndianRed, f.btnSave.BackColor)
+        f.b3.Text = g : f.b6.Text = "abc"
+        f.btnSave.PerformClick()
+        Assert.NotEqual("", f.labError.Text)
+        Assert.Equal(Color.IndianRed, f.btnSave.BackColor)
     End Sub
 
     <Fact> Public Sub RebuildPinMapWritesEveryVenuesAccountAndPin()
