@@ -72,7 +72,8 @@ Partial Public Class DraviNiaMain
 
 
             If chkOblanix.Checked Then
-
+                ' No source is fetched for Oblanix, so the list below stays empty.
+                tx = New EVVETIX.Transactions
             ElseIf chkGTtote.Checked Then
                 ' The last argument picks the source: "2" when the GTtote box is checked, "0"
                 ' otherwise.

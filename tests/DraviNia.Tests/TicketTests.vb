@@ -49,6 +49,10 @@ Public Class TicketTests
         f.dtpStart.Value = Date.Today
         Assert.DoesNotContain("100200307", Listed(f))
         Assert.Contains("100200308", Listed(f))
+        f.chkOblanix.Checked = True
+        Assert.Empty(Listed(f))
+        Assert.Equal("Transactions= 0", f.labCount.Text)
+        f.chkOblanix.Checked = False
     End Sub
 
     <Fact> Public Sub PickingATicketShowsItsDetailsAndCopiesItsSerial()
