@@ -91,6 +91,9 @@ Public Class passwords
             ' Valid only because loadOrganizations adds rows in the same order as cy.org.
             Me.ox = Me.lstOrganizations.SelectedItems(0).Index
             Me.og = Me.lstOrganizations.SelectedItems(0).Text
+            ' The group and its users belong to the organization picked before.
+            Me.gp = Nothing
+            Me.lstUsers.Items.Clear()
             Me.loadGroups()
             Me.txtLoginPassword.Text = Nothing
         End If
@@ -286,7 +289,8 @@ Public Class passwords
                 Me.labError.Text = "TELLER ALREADY ADDED"
             Else
                 msg = DraviNiaMod.wsd.tellerAdd(u, p, dtm, DraviNiaMod.cmy, Me.og, g, 0, DraviNiaMod.manager)
-                If msg = "success" Then
+                If msg <> "success" Then
+                    Me.labError.Text = msg
                 End If
             End If
         End If

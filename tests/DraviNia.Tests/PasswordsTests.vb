@@ -34,6 +34,8 @@ Public Class PasswordsTests
             Assert.Equal("Tell01", p.txtLoginPassword.Text)
             Assert.Equal("4", p.labLoginLevel.Text)
             Assert.Equal(Color.SeaGreen, p.level4.BackColor)
+            Pick(p.lstOrganizations, "AFCORG")
+            Assert.Empty(Users(p))
         Finally
             p.Close()
         End Try
